@@ -99,7 +99,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         'kann nur mit end form beendet werden 
         FileClose()
         License.Close()
@@ -118,7 +118,7 @@ Partial Public Class Form1
     ''' Restores the port and baud rate from the settings file, then applies the licence to tabs and
     ''' write buttons.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim ch_serial_port As Short = 0
         Dim ch_baudrate As Short = 0
         Dim i, k As Integer
@@ -143,12 +143,12 @@ Partial Public Class Form1
         SerialPort1.Encoding = System.Text.Encoding.Default
 
         If CheckForPritevioAdapter.ErrorCode <> 0 Then
-            PRITEVIOToolStripMenuItem.Visible = 1
-            PRITEVIOToolStripMenuItem.Enabled = 0
+            NBBToolStripMenuItem.Visible = 1
+            NBBToolStripMenuItem.Enabled = 0
             ToolStripStatusLabel2.Text = "PRITEVIO Adaptor not available"
         Else
-            PRITEVIOToolStripMenuItem.Visible = 1
-            PRITEVIOToolStripMenuItem.Enabled = 1
+            NBBToolStripMenuItem.Visible = 1
+            NBBToolStripMenuItem.Enabled = 1
             ToolStripStatusLabel2.Text = "PRITEVIO Adaptor available"
         End If
         ' The progress bar fills the status strip width left over by the three labels, minus 25
@@ -299,7 +299,7 @@ Partial Public Class Form1
                 RetStruct.ErrorCode = 0
 
                 ' PRITEVIO Interface found ...
-                PRITEVIOToolStripMenuItem.Text = "Info: PRITEVIO Interface -> COM" & Trim(Registry.PRITEVIOComPortNumber)
+                NBBToolStripMenuItem.Text = "Info: PRITEVIO Interface -> COM" & Trim(Registry.PRITEVIOComPortNumber)
             Else
                 ' Problem opening/closing the com port
                 RetStruct.IntNumber = 0

@@ -3,7 +3,9 @@ Imports System.Math
 
 Public Module functions
 
-    Declare Function GetTickCount Lib "kernel32" () As Long
+    Function GetTickCount() As Long
+        Return Environment.TickCount And &HFFFFFFFFL
+    End Function
 
     Dim Counter As Integer
     Public msgbox_rtr As MsgBoxResult
