@@ -354,6 +354,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub resize_form(ByVal tab_nr As Integer)
         Dim new_height As Integer
+        ' Only the page on show sizes the form. Each page's Layout calls this, and changing the
+        ' tab control's height lays out every page again.
+        If TabControl1.SelectedTab IsNot Nothing AndAlso TabControl1.SelectedTab.Name <> "TabPage" & tab_nr Then Exit Sub
         'form resize
         Select Case tab_nr
             Case 1
