@@ -138,9 +138,9 @@ Partial Public Class Form1
         COMBAUDRATE.Items.Add("Baudrate: 38400")
         COMBAUDRATE.Items.Add("Baudrate: 115200")
 
-        ' Encoding.Default is the system ANSI code page, so characters above 127 are converted
-        ' through it when sent and received.
-        SerialPort1.Encoding = System.Text.Encoding.Default
+        ' The port converts through the ANSI code page that Chr() uses, so every byte 0..255 of a
+        ' frame goes out as itself.
+        SerialPort1.Encoding = System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
 
         If CheckForPritevioAdapter.ErrorCode <> 0 Then
             NBBToolStripMenuItem.Visible = 1
