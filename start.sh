@@ -4,8 +4,8 @@
 set -euo pipefail
 top=$(cd "$(dirname "$0")" && pwd)
 cd "$top"
-dotnet build src -nologo -v q
-dotnet build stubs/DeviceStandIn -nologo -v q
+dotnet build src -nologo -v q -clp:ErrorsOnly
+dotnet build stubs/DeviceStandIn -nologo -v q -clp:ErrorsOnly
 gcc -shared -fPIC -O2 -o stubs/DeviceStandIn/modemctl.so stubs/DeviceStandIn/modemctl.c -ldl
 [ -f device-memory.txt ] || cp tests/QuickParam.Tests/data/device-memory.txt device-memory.txt
 export MONO_IOMAP=all
@@ -16,6 +16,6 @@ fi
 rm -f /dev/ttyUSB0
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 device-memory.txt &
 device=$!
-trap 'pkill -P $device; kill $(jobs -p) 2>/dev/null' EXIT
+trap 'socats=$(pgrep -P $device); kill $(jobs -p) $socats 2>/dev/null' EXIT
 until [ -e /dev/ttyUSB0 ]; do sleep 0.2; done
 LD_PRELOAD="$top/stubs/DeviceStandIn/modemctl.so" mono src/bin/Debug/net48/QuickParam.exe

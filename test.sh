@@ -4,8 +4,8 @@
 set -euo pipefail
 top=$(cd "$(dirname "$0")" && pwd)
 cd "$top"
-dotnet build tests/QuickParam.Tests -nologo -v q
-dotnet build stubs/DeviceStandIn -nologo -v q
+dotnet build tests/QuickParam.Tests -nologo -v q -clp:ErrorsOnly
+dotnet build stubs/DeviceStandIn -nologo -v q -clp:ErrorsOnly
 gcc -shared -fPIC -O2 -o stubs/DeviceStandIn/modemctl.so stubs/DeviceStandIn/modemctl.c -ldl
 work=$(mktemp -d)
 cp tests/QuickParam.Tests/data/device-memory.txt "$work/"
@@ -18,7 +18,7 @@ rm -f /dev/ttyUSB0 /dev/ttyUSB9
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 "$QUICKPARAM_DEVICE_MEMORY" &
 device=$!
 socat pty,raw,echo=0,link=/dev/ttyUSB9 pty,raw,echo=0 &
-trap 'pkill -P $device; kill $(jobs -p) 2>/dev/null' EXIT
+trap 'socats=$(pgrep -P $device); kill $(jobs -p) $socats 2>/dev/null' EXIT
 until [ -e /dev/ttyUSB0 ] && [ -e /dev/ttyUSB9 ]; do sleep 0.2; done
 cd "$work"
 LD_PRELOAD="$top/stubs/DeviceStandIn/modemctl.so" mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe "$top/tests/QuickParam.Tests/bin/Debug/net48/QuickParam.Tests.dll" "$@"

@@ -247,6 +247,9 @@ Partial Public Class Form1
                 Else
                     ' The tab page itself is removed, not only hidden, so its read button is gone
                     ' too.
+                    ' The page is disabled first, so its buttons report Enabled = False and
+                    ' "Read all" and "Write all" pass it by.
+                    TabControl1.TabPages(k).Enabled = False
                     TabControl1.TabPages.RemoveAt(k)   ' no access at all
                     Select Case k
                         Case 0

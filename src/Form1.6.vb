@@ -191,9 +191,9 @@ exit_function:
         Dim errorcount As Integer = 0
 
         ' Only sections whose read button is enabled are read. Each page is selected before its
-        ' read, and the tab indices 0 to 8 must stay in this section order.
+        ' read.
         If BT_ReadOverview.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(0)
+            TabControl1.SelectedTab = TabPage1
             ' Every section returns its failed-parameter count, and the counts are summed for the
             ' final result.
             errorcount += read_overview_daten()
@@ -201,47 +201,47 @@ exit_function:
         ' A cancel inside any section skips all remaining sections.
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadSystem.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(1)
+            TabControl1.SelectedTab = TabPage2
             errorcount += read_system_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadAppliction.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(2)
+            TabControl1.SelectedTab = TabPage3
             errorcount += read_application_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadPWMOutput.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(3)
+            TabControl1.SelectedTab = TabPage4
             errorcount += read_pwmoutput_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadPWMOptions.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(4)
+            TabControl1.SelectedTab = TabPage5
             errorcount += read_pwmoptions_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadPWMFilterSlope.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(5)
+            TabControl1.SelectedTab = TabPage6
             errorcount += read_pwmfilterslope_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadAnalogeOutput.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(6)
+            TabControl1.SelectedTab = TabPage7
             errorcount += read_analogoutput_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadAnalogInput.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(7)
+            TabControl1.SelectedTab = TabPage8
             errorcount += read_analoginput_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         If BT_ReadCANBus.Enabled = True Then
-            TabControl1.SelectedTab = TabControl1.TabPages.Item(8)
+            TabControl1.SelectedTab = TabPage9
             errorcount += read_canbus_daten()
         End If
         If msgbox_rtr = vbCancel Then GoTo exit_all
         ' After a full run the view returns to the overview page. A cancel skips this.
-        If BT_ReadOverview.Enabled = True Then TabControl1.SelectedTab = TabControl1.TabPages.Item(0)
+        If BT_ReadOverview.Enabled = True Then TabControl1.SelectedTab = TabPage1
 exit_all:
         ' Each section already reported its own result; this reports the total over all sections
         ' read.

@@ -18,6 +18,7 @@ Friend Module Ui
     Sub Run(body As Action, Optional answer As DialogResult = DialogResult.OK)
         Dim failure As Exception = Nothing
         Messages.Clear()
+        File.Delete(Path.Combine(Environment.CurrentDirectory, "QuickParam.ini"))
         Dim worker As New Thread(
             Sub()
                 Dim answered As New HashSet(Of Form)
@@ -46,11 +47,17 @@ Friend Module Ui
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Opens the main window as the licence window does and picks the port in Settings.</summary>
-    Function OpenMain(Optional port As String = DevicePort) As Form1
+    ''' <summary>
+    ''' Opens the main window with the port and baud rate stored in QuickParam.ini, as the program
+    ''' starts it. Its licence holds one code per tab: the test's own read-write code "RW", and "--"
+    ''' (a code in neither licence list) for the tabs given as removed.
+    ''' </summary>
+    Function OpenMain(Optional port As String = DevicePort, Optional removed As Integer() = Nothing) As Form1
+        Dim licence = String.Concat(Enumerable.Range(0, 9).Select(Function(t) If(removed IsNot Nothing AndAlso removed.Contains(t), "--", "RW")))
+        File.WriteAllText("QuickParam.ini", "COM-PORT: " & port & vbCrLf & "Baudrate: 9600" & vbCrLf & "Licence: " & licence & "-T" & vbCrLf)
+        Global.QuickParam.My.MyProject.Forms.License.license_1 = "RW"
         Dim main As Form1 = Global.QuickParam.My.MyProject.Forms.Form1
         main.Show()
-        main.COMPORT.SelectedItem = port
         Return main
     End Function
 
@@ -66,7 +73,8 @@ Friend Module Ui
 
     ''' <summary>The value stored for a parameter, as a read shows it: byte 5 low, byte 6 high.</summary>
     Function Stored(name As String) As String
-        Dim entry = Memory()(String.Format("C5 {0:X2} {1:X2}", EmpfParam.SelectValues(name, "ArrNr"), EmpfParam.SelectValues(name, "ElemNr")))
+        Dim entry As Byte() = Nothing
+        If Not Memory().TryGetValue(String.Format("C5 {0:X2} {1:X2}", EmpfParam.SelectValues(name, "ArrNr"), EmpfParam.SelectValues(name, "ElemNr")), entry) Then Return "0"
         Return (entry(1) * 256 + entry(0)).ToString()
     End Function
 
