@@ -656,9 +656,9 @@ import_end:
 
     Private Sub COMBAUDRATE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMBAUDRATE.SelectedIndexChanged
         ' Index N gives 1200 * 2^(N+3): 0 -> 9600, 1 -> 19200, 2 -> 38400. Index 3 is 76800,
-        ' tripled on the next line to 230400; index 4 is 153600.
+        ' times 3 / 2 on the next line: 115200, as its item says.
         SerialPort1.BaudRate = CInt(Math.Pow(2, (COMBAUDRATE.SelectedIndex + 3)) * 1200)
-        If COMBAUDRATE.SelectedIndex = 3 Then SerialPort1.BaudRate *= 3
+        If COMBAUDRATE.SelectedIndex = 3 Then SerialPort1.BaudRate = SerialPort1.BaudRate * 3 / 2
         ' The baud rate choice is stored together with the current port.
         edit_init_file(COMPORT.Text, COMBAUDRATE.Text, "")
     End Sub

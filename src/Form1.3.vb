@@ -200,11 +200,11 @@ Partial Public Class Form1
         SerialPort1.PortName = COMPORT.SelectedItem
         COMBAUDRATE.SelectedIndex = ch_baudrate
         ' The baud rate is derived from the list position, so the order of the items added above
-        ' must not change. Index 0 gives 2^3·1200 = 9600, index 1 gives 19200, and index 2 gives
-        ' 38400.
+        ' must not change. Index 0 gives 2^3·1200 = 9600, index 1 gives 19200, index 2 gives
+        ' 38400, and index 3 gives 76800 · 3 / 2 = 115200.
         SerialPort1.BaudRate = (2 ^ (COMBAUDRATE.SelectedIndex + 3)) * 1200
         If COMBAUDRATE.SelectedIndex = 3 Then
-            SerialPort1.BaudRate = SerialPort1.BaudRate * 3
+            SerialPort1.BaudRate = SerialPort1.BaudRate * 3 / 2
         End If
 
 

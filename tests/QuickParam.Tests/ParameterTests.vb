@@ -95,7 +95,7 @@ Public Class ParameterTests
     <Fact>
     Sub ReadAllAndWriteAllCoverTheTabsTheLicenceLeaves()
         Ui.Run(Sub()
-                   Dim main = Ui.OpenMain(removed:={1})
+                   Dim main = Ui.OpenMain(codes:="RW--RWRWRWRWRWRWRW")
                    Job(main, "BT_ReadAll_Click", main, EventArgs.Empty)
                    Assert.Equal("read OK", main.ToolStripStatusLabel3.Text)
                    Assert.Equal("", main.txtSBD.Text)

@@ -49,13 +49,13 @@ Friend Module Ui
 
     ''' <summary>
     ''' Opens the main window with the port and baud rate stored in QuickParam.ini, as the program
-    ''' starts it. Its licence holds one code per tab: the test's own read-write code "RW", and "--"
-    ''' (a code in neither licence list) for the tabs given as removed.
+    ''' starts it. Its licence holds one code per tab, of the test's own: "RW" (in license_1) keeps
+    ''' a tab, "RO" (in license_2) disables its writing, "--" (in neither) removes it.
     ''' </summary>
-    Function OpenMain(Optional port As String = DevicePort, Optional removed As Integer() = Nothing) As Form1
-        Dim licence = String.Concat(Enumerable.Range(0, 9).Select(Function(t) If(removed IsNot Nothing AndAlso removed.Contains(t), "--", "RW")))
-        File.WriteAllText("QuickParam.ini", "COM-PORT: " & port & vbCrLf & "Baudrate: 9600" & vbCrLf & "Licence: " & licence & "-T" & vbCrLf)
+    Function OpenMain(Optional port As String = DevicePort, Optional codes As String = "RWRWRWRWRWRWRWRWRW") As Form1
+        File.WriteAllText("QuickParam.ini", "COM-PORT: " & port & vbCrLf & "Baudrate: 9600" & vbCrLf & "Licence: " & codes & "-T" & vbCrLf)
         Global.QuickParam.My.MyProject.Forms.License.license_1 = "RW"
+        Global.QuickParam.My.MyProject.Forms.License.license_2 = "RO"
         Dim main As Form1 = Global.QuickParam.My.MyProject.Forms.Form1
         main.Show()
         Return main
