@@ -2039,31 +2039,31 @@ Public Module functions
                 strTempSerial = strTempSerial + Format(lngAddress, "00000")
             ElseIf intOem = 247 Then
                 strTempSerial = "990"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 248 Then
                 strTempSerial = "989"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 249 Then
                 strTempSerial = "9880"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 250 Then
                 strTempSerial = "987"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 251 Then
                 strTempSerial = "986"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 252 Then
                 strTempSerial = "985"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 253 Then
                 strTempSerial = "984"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 254 Then
                 strTempSerial = "983"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             ElseIf intOem = 255 Then
                 strTempSerial = "999"
-                strTempSerial = Format(SetSerNr(Val(strTempSerial), lngAddress), "00000000")
+                strTempSerial = SetSerNr(Val(strTempSerial), lngAddress)
             Else
                 ' Any other OEM code shows a message and falls back to 98200.
                 MsgBox("The OEM code is not allowed with this product group value." + vbNewLine + "Please enter the correct product group first.", MsgBoxStyle.Information, "Checksum Error")
