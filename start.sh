@@ -12,6 +12,7 @@ export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb :98 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     export DISPLAY=:98
+    until [ -e /tmp/.X11-unix/X98 ]; do sleep 0.2; done
 fi
 rm -f /dev/ttyUSB0
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 device-memory.txt &

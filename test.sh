@@ -13,6 +13,7 @@ export QUICKPARAM_DEVICE_MEMORY="$work/device-memory.txt" MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     export DISPLAY=:97
+    until [ -e /tmp/.X11-unix/X97 ]; do sleep 0.2; done
 fi
 rm -f /dev/ttyUSB0 /dev/ttyUSB9
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 "$QUICKPARAM_DEVICE_MEMORY" &
@@ -21,4 +22,4 @@ socat pty,raw,echo=0,link=/dev/ttyUSB9 pty,raw,echo=0 &
 trap 'socats=$(pgrep -P $device); kill $(jobs -p) $socats 2>/dev/null' EXIT
 until [ -e /dev/ttyUSB0 ] && [ -e /dev/ttyUSB9 ]; do sleep 0.2; done
 cd "$work"
-LD_PRELOAD="$top/stubs/DeviceStandIn/modemctl.so" mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe "$top/tests/QuickParam.Tests/bin/Debug/net48/QuickParam.Tests.dll" "$@"
+LD_PRELOAD="$top/stubs/DeviceStandIn/modemctl.so" mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe "$top/tests/QuickParam.Tests/bin/Debug/net48/QuickParam.Tests.dll" "$@"
