@@ -2,7 +2,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        License.Close()
+        ' Ends the program directly: Mono refuses to close the licence window while this window
+        ' runs as its modal dialog.
+        Application.Exit()
     End Sub
 
     Private Sub LicenceManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicenceManagerToolStripMenuItem.Click
