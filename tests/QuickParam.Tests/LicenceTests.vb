@@ -31,6 +31,15 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Sub ExitClosesTheProgramsWindows()
+        Ui.Run(Sub()
+                   Dim main = Ui.OpenMain()
+                   Job(main, "ExitToolStripMenuItem_Click", main, EventArgs.Empty)
+                   Assert.True(main.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SettingsSetThePortAndBaudRateAndStoreThem()
         Ui.Run(Sub()
                    Dim main = Ui.OpenMain()
