@@ -14,7 +14,7 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:98
     until [ -e /tmp/.X11-unix/X98 ]; do sleep 0.2; done
 fi
-rm -f /dev/ttyUSB0
+[ -L /dev/ttyUSB0 ] && rm -f /dev/ttyUSB0
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 device-memory.txt &
 device=$!
 trap 'socats=$(pgrep -P $device); kill $(jobs -p) $socats 2>/dev/null' EXIT

@@ -15,7 +15,7 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:97
     until [ -e /tmp/.X11-unix/X97 ]; do sleep 0.2; done
 fi
-rm -f /dev/ttyUSB0 /dev/ttyUSB9
+for link in /dev/ttyUSB0 /dev/ttyUSB9; do [ -L "$link" ] && rm -f "$link"; done
 mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe /dev/ttyUSB0 "$QUICKPARAM_DEVICE_MEMORY" &
 device=$!
 socat pty,raw,echo=0,link=/dev/ttyUSB9 pty,raw,echo=0 &
