@@ -80,13 +80,14 @@ Module Device
     Function Answer(request As Byte()) As Byte()
         Dim reply(19) As Byte
         reply(0) = &HFF
-        Dim key As String = String.Format("{0:X2} {1:X2} {2:X2}", request(1), request(2), request(3))
+        ' Memory is kept by key and array/element (bytes 3, 4), for C9 by index/sub-index (bytes 2, 3).
+        Dim at As Integer = If(request(1) = &HC9, 2, 3)
+        Dim key As String = String.Format("{0:X2} {1:X2} {2:X2}", request(1), request(at), request(at + 1))
         Select Case request(1)
             Case &HC5, &HD7
                 ' Parameters (C5 -> C3), and production number and date (D7 -> D9, ack 0).
                 Dim ackByte As Byte? = If(request(1) = &HD7, CByte(0), Ack(request(3)))
                 If ackByte Is Nothing Then Return Nothing
-                key = String.Format("{0:X2} {1:X2} {2:X2}", request(1), request(3), request(4))
                 If (request(2) And &H80) <> 0 Then
                     Memory(key) = request.Skip(5).Take(11).ToArray()
                     Save()
