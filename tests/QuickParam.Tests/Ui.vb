@@ -100,7 +100,7 @@ Friend Module Ui
         Next
     End Sub
 
-    ''' <summary>Field names to parameter names for a group of 20 channels.</summary>
+    ''' <summary>Field names to parameter names for a group of channels, 1 to 20 unless given.</summary>
     Function Channels(box As String, param As String, Optional first As Integer = 1, Optional last As Integer = 20) As Dictionary(Of String, String)
         Return Enumerable.Range(first, last - first + 1).ToDictionary(Function(n) box & n, Function(n) param & n)
     End Function
