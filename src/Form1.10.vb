@@ -568,25 +568,25 @@ import_end:
          "txtMaxDCChannel19", _
          "txtMaxDCChannel20", _
          "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
-         "txtDCTypeChannel1", _
+         "txtDCTypeChannel2", _
+         "txtDCTypeChannel3", _
+         "txtDCTypeChannel4", _
+         "txtDCTypeChannel5", _
+         "txtDCTypeChannel6", _
+         "txtDCTypeChannel7", _
+         "txtDCTypeChannel8", _
+         "txtDCTypeChannel9", _
+         "txtDCTypeChannel10", _
+         "txtDCTypeChannel11", _
+         "txtDCTypeChannel12", _
+         "txtDCTypeChannel13", _
+         "txtDCTypeChannel14", _
+         "txtDCTypeChannel15", _
+         "txtDCTypeChannel16", _
+         "txtDCTypeChannel17", _
+         "txtDCTypeChannel18", _
+         "txtDCTypeChannel19", _
+         "txtDCTypeChannel20", _
          "txtDCZeroChannel1", _
          "txtDCZeroChannel2", _
          "txtDCZeroChannel3", _

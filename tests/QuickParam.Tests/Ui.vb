@@ -66,6 +66,24 @@ Friend Module Ui
         Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
     End Function
 
+    ''' <summary>
+    ''' Answers the next showing of one of the program's file dialogs with a path, as a user types
+    ''' the name and presses Open or Save.
+    ''' </summary>
+    Sub AnswerFile(dialog As FileDialog, path As String)
+        Dim hidden = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick,
+            Sub()
+                Dim shown As Form = GetType(CommonDialog).GetField("form", hidden).GetValue(dialog)
+                If shown Is Nothing OrElse Not shown.Visible Then Return
+                answer.Stop()
+                CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = path
+                GetType(FileDialog).GetMethod("OnClickOpenSaveButton", hidden).Invoke(dialog, {dialog, EventArgs.Empty})
+            End Sub
+        answer.Start()
+    End Sub
+
     ''' <summary>The stand-in's memory: "C5 05 03" (key, array, element) to the stored bytes.</summary>
     Function Memory() As Dictionary(Of String, Byte())
         Return File.ReadAllLines(Environment.GetEnvironmentVariable("QUICKPARAM_DEVICE_MEMORY")).Where(Function(l) l.Contains(":") AndAlso Not l.StartsWith("#")).ToDictionary(Function(l) l.Split(":"c)(0), Function(l) l.Split(":"c)(1).Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(h) Convert.ToByte(h, 16)).ToArray())
