@@ -630,7 +630,9 @@ import_end:
         ' The upper bound 306 is fixed and must stay equal to the last index of params; a larger
         ' bound runs past the array.
         For i = 0 To 306
-            object_found = Me.Controls.Find(params(i), True)
+            ' Each page is searched itself, so the fields of a page that the licence removed, which
+            ' Export writes all the same, are counted too.
+            object_found = {TabPage1, TabPage2, TabPage3, TabPage4, TabPage5, TabPage6, TabPage7, TabPage8, TabPage9}.SelectMany(Function(page) page.Controls.Find(params(i), True)).ToArray()
             ' Find(...)(0) throws if a listed name has no matching control.
             line_cs_str = object_found(0).text
             If line_cs_str <> "" Then

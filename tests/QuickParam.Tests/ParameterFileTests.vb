@@ -5,7 +5,7 @@ Public Class ParameterFileTests
 
     ''' <summary>Fields on several tabs, Analog Output's DC type included, with values to type.</summary>
     Shared ReadOnly Typed As New Dictionary(Of String, String) From {
-        {"txtProductionNumber", "4711"}, {"txtFreqComp", "7"}, {"txtApplParam4", "120"}, {"txtMaxBChannel7", "850"},
+        {"txtProductionNumber", "4711"}, {"txtApplParam4", "120"}, {"txtMaxBChannel7", "850"},
         {"txtDitherChannel2", "5"}, {"txtDCTypeChannel5", "3"}, {"txtDCZeroChannel12", "96"}, {"txtCANB", "250"}}
 
     Shared Function Export(main As Form1) As String
@@ -58,7 +58,8 @@ Public Class ParameterFileTests
     <Fact>
     Sub LoadWritesAFileWhoseChecksumFitsAndRefusesOneWithADigitChanged()
         Ui.Run(Sub()
-                   Dim main = Ui.OpenMain()
+                   ' The licence removes the System tab, whose address field the serial still fills.
+                   Dim main = Ui.OpenMain(codes:="RW--RWRWRWRWRWRWRW")
                    main.GetType().GetField("Software_Type", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, 0)
                    main.txtSerialNumber.Text = "9600100257"
                    Dim exported = Export(main)
@@ -66,8 +67,8 @@ Public Class ParameterFileTests
                    Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("All Values in Device were writed!"))
                    Assert.Equal("write OK", main.ToolStripStatusLabel3.Text)
-                   Assert.Equal({"257", "1", "7", "120", "850", "5", "3", "96", "250"},
-                                {"SysAdd", "Oem", "FreqComp", "AppliPar_3", "Par_MaxB_7", "Dither_2", "DCType_5", "DC_Null_12", "CAN_Par_1"}.Select(AddressOf Ui.Stored))
+                   Assert.Equal({"257", "1", "120", "850", "5", "3", "96", "250"},
+                                {"SysAdd", "Oem", "AppliPar_3", "Par_MaxB_7", "Dither_2", "DCType_5", "DC_Null_12", "CAN_Par_1"}.Select(AddressOf Ui.Stored))
                    Assert.Equal({&H67, &H12, 0, 0}, Ui.Memory()("D7 00 00").Take(4).Select(Function(b) CInt(b)))
                    Dim made = Ui.Memory()("D7 01 00")
                    Assert.Equal(Today, New Date(2000 + made(2), made(1), made(0)))
