@@ -69,9 +69,8 @@ Public Class ParameterFileTests
                    Assert.Equal("write OK", main.ToolStripStatusLabel3.Text)
                    Assert.Equal({"257", "1", "120", "850", "5", "3", "96", "250"},
                                 {"SysAdd", "Oem", "AppliPar_3", "Par_MaxB_7", "Dither_2", "DCType_5", "DC_Null_12", "CAN_Par_1"}.Select(AddressOf Ui.Stored))
-                   Assert.Equal({&H67, &H12, 0, 0}, Ui.Memory()("D7 00 00").Take(4).Select(Function(b) CInt(b)))
-                   Dim made = Ui.Memory()("D7 01 00")
-                   Assert.Equal(Today, New Date(2000 + made(2), made(1), made(0)))
+                   Assert.Equal(New Byte() {&H67, &H12, 0, 0}, Ui.Memory()("D7 00 00").Take(4))
+                   Assert.Equal(New Byte() {Now.Day, Now.Month, Now.Year Mod 100}, Ui.Memory()("D7 01 00").Take(3))
 
                    File.WriteAllText(exported, File.ReadAllText(exported).Replace("[850]", "[851]"))
                    Ui.Messages.Clear()
