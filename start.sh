@@ -8,7 +8,7 @@ dotnet build src -nologo -v q -clp:ErrorsOnly
 dotnet build stubs/DeviceStandIn -nologo -v q -clp:ErrorsOnly
 gcc -shared -fPIC -O2 -o stubs/DeviceStandIn/modemctl.so stubs/DeviceStandIn/modemctl.c -ldl
 [ -f device-memory.txt ] || cp tests/QuickParam.Tests/data/device-memory.txt device-memory.txt
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE="$top/fonts.conf"
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb :98 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     export DISPLAY=:98

@@ -9,7 +9,7 @@ dotnet build stubs/DeviceStandIn -nologo -v q -clp:ErrorsOnly
 gcc -shared -fPIC -O2 -o stubs/DeviceStandIn/modemctl.so stubs/DeviceStandIn/modemctl.c -ldl
 work=$(mktemp -d)
 cp tests/QuickParam.Tests/data/device-memory.txt "$work/"
-export QUICKPARAM_DEVICE_MEMORY="$work/device-memory.txt" MONO_IOMAP=all
+export QUICKPARAM_DEVICE_MEMORY="$work/device-memory.txt" MONO_IOMAP=all FONTCONFIG_FILE="$top/fonts.conf"
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     export DISPLAY=:97

@@ -274,6 +274,10 @@ Partial Public Class Form1
                 End If
                 k = k - 1
             Next
+            ' A removed selected tab leaves the page now in its place hidden, so the first page is
+            ' selected again to show it.
+            TabControl1.SelectedIndex = -1
+            TabControl1.SelectedIndex = 0
             str_temp = "SXTZ5IH3JNGVSWJHBFCUS4IONHCIOH7CG0YHPSKIHDI88JST5FR78UAEDOMAZZ5TNXTIAD6G3E764F3RTUK9W366XDSYHI7F5SMG3CF8KU34F2IHIOS8HX1ZGWDBCO1IWMDHNCE9RAX2RSERA08L39BNSSKSJ2GPLB2DCDGB5H7X91LPQWRJKOHN56HH8IP1GMFGGAPFERMSKNLRB3DBO8HJ"
             ' Only the text after the first "-" is looked up. With no "-", InStr gives 0 and the
             ' whole licence is used.

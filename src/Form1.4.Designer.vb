@@ -657,7 +657,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.ClientSize = New System.Drawing.Size(866, 541)
         Me.Controls.Add(Me.FileTextBox)
         Me.Controls.Add(Me.BT_WriteAll)

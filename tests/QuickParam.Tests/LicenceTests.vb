@@ -31,6 +31,20 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Sub MainWindowShowsTheFirstRemainingPageAndTheStatusBarBelowTheButtons()
+        Ui.Run(Sub()
+                   Dim main = Ui.OpenMain(codes:="--RWRWRWRWRWRWRWRW")
+                   Assert.Same(main.TabPage2, main.TabControl1.SelectedTab)
+                   Assert.True(main.TabPage2.Visible)
+                   Assert.Equal(main.BT_WriteSystem.Bottom + 60, main.TabControl1.Height)
+                   For Each page As TabPage In main.TabControl1.TabPages
+                       main.TabControl1.SelectedTab = page
+                       Assert.InRange(main.StatusStrip1.Top, main.BT_ReadAll.Bottom, main.ClientSize.Height - main.StatusStrip1.Height)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub ExitClosesTheProgramsWindows()
         Ui.Run(Sub()
                    Dim main = Ui.OpenMain()
