@@ -76,6 +76,8 @@ Partial Public Class Form1
         Dim myPen2 As Pen
 
         ' The bitmap is attached before drawing, and all later drawing goes into this same bitmap.
+        ' The previous one is released first.
+        If pbxDip.Image IsNot Nothing Then pbxDip.Image.Dispose()
         pbxDip.Image = bm
 
         xwidth = pbxDip.Width - 10
@@ -106,6 +108,8 @@ Partial Public Class Form1
                 End If
                 g.DrawLine(myPen, (curwidth * i) + 2, 0, (curwidth * (i + 0)) + 2, CInt(ywidth / 2))
                 g.DrawLine(myPen2, (curwidth * i) + 2, CInt(ywidth / 2), (curwidth * (i + 0)) + 2, ywidth)
+                myPen.Dispose()
+                myPen2.Dispose()
             Next i
 
             dip_str = ""
@@ -126,12 +130,15 @@ Partial Public Class Form1
                 End If
                 g.DrawLine(myPen, (curwidth * n) + 2, 0, (curwidth * (n + 0)) + 2, CInt(ywidth / 2))
                 g.DrawLine(myPen2, (curwidth * n) + 2, CInt(ywidth / 2), (curwidth * (n + 0)) + 2, ywidth)
+                myPen.Dispose()
+                myPen2.Dispose()
             Next n
 
             txtDipVals.Text = "low: S1 ... S8     high: S1 ... S8"
             txtDipVals.Visible = True
             pbxDip.Visible = True
         End If
+        g.Dispose()
 
     End Sub
     Public Function BitTest(ByVal v As Long, ByVal b As Integer) As Boolean
@@ -176,10 +183,11 @@ Partial Public Class Form1
         Dim r_value As Object
         Dim cnt_write As Long = 0
         Dim cnt_all_write As Long = 0
+        Dim file_read As System.IO.StreamReader = Nothing
 
         OpenFileDialog1.Title = "import File Dialog"
         ' Set Filters 
-        OpenFileDialog1.InitialDirectory = Environment.SpecialFolder.MyComputer
+        OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyComputer)
         OpenFileDialog1.Filter = _
         "Text File (*.txt)|*.txt"
         OpenFileDialog1.RestoreDirectory = True
@@ -188,7 +196,6 @@ Partial Public Class Form1
             If OpenFileDialog1.FileName = "" Then
             Else
 
-                Dim file_read As System.IO.StreamReader
                 Dim text_line As String
                 Dim n_tmp As Integer
                 Dim line_cs_str1, line_cs_str2 As String
@@ -205,7 +212,9 @@ Partial Public Class Form1
                 End If
 
                 ' Keys are disabled only after the user confirms. The earlier Exit Sub leaves them
-                ' untouched, and every path below ends at import_end, which enables them again.
+                ' untouched, and every path below ends at import_end, which enables them again. A
+                ' runtime error, from a line that the digit sum or Mid cannot take, ends there too.
+                On Error GoTo import_end
                 DisableAllKeys()
                 file_read = New System.IO.StreamReader(OpenFileDialog1.FileName)
                 text_line = ""
@@ -230,7 +239,7 @@ Partial Public Class Form1
                             For i = 1 To Len(line_cs_str2)
                                 ' Each character inside the brackets is converted to a number and
                                 ' added, so "[120]" adds 1+2+0 = 3. A non-digit character between
-                                ' the brackets throws here.
+                                ' the brackets throws here and ends at import_end.
                                 line_cs_sum_calc += Mid(line_cs_str2, i, 1)
                             Next i
                         End If
@@ -265,11 +274,11 @@ Partial Public Class Form1
 
                             n_tmp = InStr(1, text_line, "- ")
                             ' The key ends at the first tab after "- ". A line with "(" but no "-
-                            ' " or no tab gives a bad length for Mid and throws.
+                            ' " or no tab gives a bad length for Mid and throws, ending at import_end.
                             k = InStr(n_tmp, text_line, vbTab)
                             temp_str1 = Trim(Mid(text_line, n_tmp + 2, k - n_tmp - 2))
-                            temp_str1.Replace(vbTab, "")
-                            temp_str1.Replace(" ", "")
+                            temp_str1 = temp_str1.Replace(vbTab, "")
+                            temp_str1 = temp_str1.Replace(" ", "")
 
                             n_tmp = InStr(1, text_line, "[")
                             k = InStr(1, text_line, "]")
@@ -300,7 +309,7 @@ Partial Public Class Form1
                     file_read.Close()
 
                     MsgBox("All Values in Device were writed!")
-                    WriteProductionDate()
+                    If Not WriteProductionDate() Then cnt_all += 1
                     get_result(cnt_all, "write")
                 End If
 
@@ -308,6 +317,9 @@ Partial Public Class Form1
         End If
 
 import_end:
+        ' The file is closed on every path, and a runtime error is reported as one more failure.
+        If file_read IsNot Nothing Then file_read.Close()
+        If Err.Number <> 0 Then get_result(cnt_all + 1, "write")
         ToolStripProgressBar1.Value = 0
         ' msgbox_rtr is reset so a cancel from this import does not abort the next one.
         msgbox_rtr = vbNo

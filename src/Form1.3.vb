@@ -191,13 +191,16 @@ Partial Public Class Form1
             ToolStripStatusLabel1.Text = "no COM-Port selected"
             ToolStripProgressBar1.Width = (StatusStrip1.Width - (ToolStripStatusLabel1.Width + ToolStripStatusLabel2.Width + ToolStripStatusLabel3.Width)) - 25
         End If
-        ' Index 0 needs at least one listed port; with no serial ports the setter throws.
-        COMPORT.SelectedIndex = ch_serial_port
-        ToolStripStatusLabel1.Text = COMPORT.SelectedItem & " selected"
-        ToolStripProgressBar1.Width = (StatusStrip1.Width - (ToolStripStatusLabel1.Width + ToolStripStatusLabel2.Width + ToolStripStatusLabel3.Width)) - 25
-        ' This is set after the adaptor check because IsComPortAvailable leaves
-        ' SerialPort1.PortName on the port it tested.
-        SerialPort1.PortName = COMPORT.SelectedItem
+        ' Index 0 needs at least one listed port; with no serial ports none is selected, and every
+        ' transfer asks for a port.
+        If COMPORT.Items.Count > 0 Then
+            COMPORT.SelectedIndex = ch_serial_port
+            ToolStripStatusLabel1.Text = COMPORT.SelectedItem & " selected"
+            ToolStripProgressBar1.Width = (StatusStrip1.Width - (ToolStripStatusLabel1.Width + ToolStripStatusLabel2.Width + ToolStripStatusLabel3.Width)) - 25
+            ' This is set after the adaptor check because IsComPortAvailable leaves
+            ' SerialPort1.PortName on the port it tested.
+            SerialPort1.PortName = COMPORT.SelectedItem
+        End If
         COMBAUDRATE.SelectedIndex = ch_baudrate
         ' The baud rate is derived from the list position, so the order of the items added above
         ' must not change. Index 0 gives 2^3·1200 = 9600, index 1 gives 19200, index 2 gives
@@ -661,8 +664,10 @@ Partial Public Class Form1
         End If
 
 ' This label is both the error target and the normal end, so the progress reset, the result report
-' and EnableAllKeys run on every path. A cancel jumps here without adding to error_counter.
+' and EnableAllKeys run on every path. A cancel jumps here without adding to error_counter; a
+' runtime error counts as one more failure.
 error_in_read_overview_daten:
+        If Err.Number <> 0 Then error_counter += 1
         If error_counter > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical, "Attention!")
@@ -681,9 +686,7 @@ error_in_read_overview_daten:
         ToolStripProgressBar1.Maximum = 2
         ToolStripProgressBar1.Value = 0
         DisableAllKeys()
-        ' The result of WriteProductionDate is not counted, so a failed date write does not raise
-        ' error_counter.
-        WriteProductionDate()
+        If Not (WriteProductionDate()) Then error_counter += 1
         If Not (WriteSeriennummer(txtSerialNumber.Text)) Then error_counter += 1
         ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
         System.Windows.Forms.Application.DoEvents()
@@ -697,7 +700,9 @@ error_in_read_overview_daten:
             GoTo error_in_write_overview_daten
         End If
 
+' A runtime error counts as one more failure.
 error_in_write_overview_daten:
+        If Err.Number <> 0 Then error_counter += 1
         If error_counter > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical, "Attention!")

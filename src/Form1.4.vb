@@ -3,8 +3,8 @@ Partial Public Class Form1
 
     Private Function read_system_daten() As Integer
 
-        ' A runtime error jumps to L1 without changing fault_tempra. The port is closed and the
-        ' message shown only if a parameter had already failed before the error.
+        ' A runtime error jumps to L1, where it counts as one more failure, so the port is closed
+        ' and the message shown.
         On Error GoTo L1
 
         Dim fault_tempra As Integer
@@ -150,6 +150,7 @@ Partial Public Class Form1
 
         End If
 L1:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
 
         ' The port is closed whenever at least one parameter failed, even if every later one
         ' succeeded.
@@ -316,6 +317,7 @@ L1:
         End If
 
 L1:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
         If fault_tempra > 0 Then
 
             CloseRS232()
@@ -371,6 +373,7 @@ L1:
         Next
 
 L0:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
 
         If fault_tempra > 0 Then
 
@@ -415,6 +418,7 @@ L0:
 
 
 L0:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
 
         If fault_tempra > 0 Then
 
@@ -458,8 +462,8 @@ L0:
 
             ' Here the box suffix and the key suffix are both the channel number, e.g. n = 3 reads
             ' txtMinAChannel3 from Par_MinA_3. Find searches only the direct children of TabPage4.
-            ' If no box matches, the (0) index raises an error and control jumps to L0 with the
-            ' count as it stands.
+            ' If no box matches, the (0) index raises an error and control jumps to L0, which counts
+            ' it as a failure.
             If Not read_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
@@ -489,6 +493,7 @@ L0:
         Next
 
 L0:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
 
         If fault_tempra > 0 Then
 
@@ -553,6 +558,7 @@ L0:
         Next
 
 L0:
+        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
 
         If fault_tempra > 0 Then
 

@@ -10,7 +10,7 @@ Partial Public Class Form1
 
         ' Maximum must equal the number of steps below (11). Setting Value above Maximum raises
         ' ArgumentOutOfRangeException, which On Error would turn into a jump to L1 partway
-        ' through, so raise it for every parameter added.
+        ' through, counted as a failure, so raise it for every parameter added.
         ToolStripProgressBar1.Maximum = 11
         ToolStripProgressBar1.Value = 0
 
@@ -85,6 +85,7 @@ Partial Public Class Form1
         End If
 
 L1:
+        If Err.Number <> 0 Then result = result + 1
         ' The serial port is closed and the error box shown only when at least one parameter
         ' failed. A Cancel with no failures closes nothing.
         If result > 0 Then
@@ -182,6 +183,7 @@ L1:
         End If
 
 L1:
+        If Err.Number <> 0 Then result = result + 1
         If result > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attention!")
@@ -217,8 +219,8 @@ L1:
         For i = 1 To 20
 
             ' Controls.Find searches only the direct children of TabPage6, and the (0) index
-            ' throws if no control has that exact name. That error jumps to L0 and ends the whole
-            ' read. For i = 7 this looks up "txtDitherChannel7" and reads "Dither_7".
+            ' throws if no control has that exact name. That error jumps to L0, counts as a failure
+            ' and ends the whole read. For i = 7 this looks up "txtDitherChannel7" and reads "Dither_7".
             If read_single_param(CType(TabPage6.Controls.Find("txtDitherChannel" + Trim(Format(i, "")), False)(0), TextBox), "Dither_" + Trim(Format(i, ""))) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
@@ -247,6 +249,7 @@ L1:
         Next
 
 L0:
+        If Err.Number <> 0 Then result = result + 1
         If result > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attention!")
@@ -302,6 +305,7 @@ L0:
         Next
 
 L0:
+        If Err.Number <> 0 Then result = result + 1
         If result > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attention!")
@@ -361,6 +365,7 @@ L0:
         Next
 
 L0:
+        If Err.Number <> 0 Then result = result + 1
         If result > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attention!")
@@ -414,6 +419,7 @@ L0:
         Next
 
 L0:
+        If Err.Number <> 0 Then result = result + 1
         If result > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attention!")

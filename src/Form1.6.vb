@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     Private Function read_analoginput_daten() As Integer
         ' A runtime error, such as Controls.Find returning no match for a name, jumps straight to
-        ' exit_function. The count then holds only the failures recorded before that point.
+        ' exit_function, where it counts as one more failure.
         On Error GoTo exit_function
         Dim fehlerzaehler As Integer = 0
 
@@ -44,6 +44,7 @@ Partial Public Class Form1
         Next
 
 exit_function:
+        If Err.Number <> 0 Then fehlerzaehler = fehlerzaehler + 1
         If fehlerzaehler > 0 Then
             ' The port is closed on any failed parameter, before the message box is shown.
             CloseRS232()
@@ -88,6 +89,7 @@ exit_function:
         Next
 
 exit_function:
+        If Err.Number <> 0 Then fehlerzaehler = fehlerzaehler + 1
         If fehlerzaehler > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical, "Attention!")
@@ -129,6 +131,7 @@ exit_function:
         If msgbox_rtr = vbCancel Then GoTo exit_function
 
 exit_function:
+        If Err.Number <> 0 Then fehlerzaehler = fehlerzaehler + 1
         If fehlerzaehler > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical, "Attention!")
@@ -162,6 +165,7 @@ exit_function:
         If msgbox_rtr = vbCancel Then GoTo exit_function
 
 exit_function:
+        If Err.Number <> 0 Then fehlerzaehler = fehlerzaehler + 1
         If fehlerzaehler > 0 Then
             CloseRS232()
             MsgBox("Error occurred, please try again!", MsgBoxStyle.Critical, "Attention!")

@@ -22,7 +22,7 @@ Partial Public Class Form1
 
         ' This title appears only in the dialog caption. It does not affect the file.
         SaveFileDialog1.Title = "export File Dialog"
-        SaveFileDialog1.InitialDirectory = Environment.SpecialFolder.MyComputer
+        SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyComputer)
         ' Only text files are offered. With the dialog's default AddExtension setting, ".txt" is
         ' added when the user types a name without an extension.
         SaveFileDialog1.Filter = "Text File (*.txt)|*.txt"

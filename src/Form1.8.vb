@@ -11,7 +11,7 @@ Partial Public Class Form1
         'Browse for input file.
         With OpenFileDialog1
             .Title = "import File Dialog"
-            .InitialDirectory = CStr(17)
+            .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyComputer)
             .Filter = "Text File (*.txt)|*.txt"
             .RestoreDirectory = True
             .FileName = ""
@@ -27,7 +27,8 @@ Partial Public Class Form1
                 Do While objreader.Peek() >= 0
                     MyInput = objreader.ReadLine()
                     Index1 = InStr(1, MyInput, "(") ' get index of opening bracket
-                    If Index1 > 0 Then ' new style format was found
+                    ' A new-style line also holds its value in square brackets.
+                    If Index1 > 0 And InStr(MyInput, "]") > InStr(MyInput, "[") Then ' new style format was found
                         Index2 = InStr(1, MyInput, ")") ' index of closing bracket
                         ' Mid is 1-based. For "(txtA)[5]", Index1 is 1 and Index2 is 6, so
                         ' Mid(MyInput, 2, 4) gives "txtA".
@@ -48,12 +49,13 @@ Partial Public Class Form1
                             End If
                         End If
                     End If
-                    ' Reached when a line has no round brackets or names no existing control. The
-                    ' square-bracket text then becomes the section heading.
+                    ' Reached when a line has no round brackets, no value in square brackets or names no
+                    ' existing control. The square-bracket text then becomes the section heading.
                     Index1 = InStr(1, MyInput, "[") ' index of opening square bracket
                     If Index1 > 0 Then
                         Index2 = InStr(1, MyInput, "]") ' index of closing square bracket
-                        TabControlName = Mid(MyInput, Index1 + 1, Index2 - Index1 - 1) ' Get Tab Control name
+                        ' Without a closing bracket after it, the heading stays as it was.
+                        If Index2 > Index1 Then TabControlName = Mid(MyInput, Index1 + 1, Index2 - Index1 - 1) ' Get Tab Control name
                     End If
                     ' The heading carries over, so a line without brackets is passed with the last
                     ' heading seen, or with an empty name before any heading.

@@ -3,8 +3,12 @@ Imports System.Math
 
 Public Module functions
 
+    ''' <summary>
+    ''' Milliseconds from the system's monotonic clock, in 64 bits, so that it never wraps and an end
+    ''' time that Delay_ms adds to it is always reached.
+    ''' </summary>
     Function GetTickCount() As Long
-        Return Environment.TickCount And &HFFFFFFFFL
+        Return Stopwatch.GetTimestamp() \ (Stopwatch.Frequency \ 1000)
     End Function
 
     Dim Counter As Integer
@@ -1580,7 +1584,7 @@ Public Module functions
         SendValues.val4 = val0
 
         apo = WriteData("ProdNr", SendValues)
-        Return True
+        Return apo
 
     End Function
 
@@ -1752,7 +1756,6 @@ Public Module functions
         Dim tString, HiTemp, LoTemp As String
         Dim innerString, intstr As String
         Dim Addy As Long
-        Dim TempOem As String
         Dim DipText As String = ""
 
 
@@ -1781,12 +1784,8 @@ Public Module functions
         Form1.txtDipVals.Text = DipText
 
 
-        TempOem = Mid(Serial, 6)
-        Form1.txtSystemAdd.Text = CLng(TempOem)
-        ' Digits 3 to 5 are shown as the OEM code for every family, not the mapping in
-        ' SerialToOem.
-        TempOem = Mid(Serial, 3, 3)
-        Form1.txtOEMCode.Text = CLng(TempOem)
+        Form1.txtSystemAdd.Text = Addy
+        Form1.txtOEMCode.Text = SerialToOem(Serial)
 
     End Sub
     ''' <summary>
@@ -2256,11 +2255,12 @@ Public Module functions
         recData = ReadData("ProdDate")
 
         If (recData.no_error) Then
-            ' An out-of-range day or month falls back to 1, and an out-of-range year to 0.
+            ' An out-of-range day or month falls back to 1, and an out-of-range year to 0. Month 0,
+            ' as an unprogrammed unit holds, is out of range too.
             If recData.val1 > 31 Then
                 recData.val1 = 1
             End If
-            If recData.val2 > 12 Then
+            If recData.val2 > 12 Or recData.val2 = 0 Then
                 recData.val2 = 1
             End If
             If recData.val3 > 99 Then
@@ -2297,9 +2297,9 @@ Public Module functions
 
     ''' <summary>
     ''' Writes the current local date as day, month and two-digit year in one frame. It is accepted
-    ''' only when the device echoes those bytes.
+    ''' only when the device echoes those bytes, and the result says whether it was.
     ''' </summary>
-    Public Sub WriteProductionDate()
+    Public Function WriteProductionDate() As Boolean
         Dim rtr, temp As Object
         Dim datVal As WriteType
         Dim currentDate As Date
@@ -2310,5 +2310,6 @@ Public Module functions
         datVal.val3 = Mid(currentDate.Year, 3, 2)
         Delay_ms(10)
         rtr = WriteData("ProdDate", datVal)
-    End Sub
+        Return rtr
+    End Function
 End Module

@@ -78,6 +78,14 @@ Public Class ParameterFileTests
                    Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Wrong File Format from PRITEVIO Parameter Settings!"))
                    Assert.Equal("850", Ui.Stored("Par_MaxB_7"))
+
+                   ' A value the digit sum cannot take ends the load with an error, the keys enabled again.
+                   File.WriteAllText(exported, File.ReadAllText(exported).Replace("[851]", "[-851]"))
+                   Ui.AnswerFile(main.OpenFileDialog1, exported)
+                   Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
+                   Assert.Equal("1 write Error", main.ToolStripStatusLabel3.Text)
+                   Assert.True(main.Enabled)
+                   Assert.Equal("850", Ui.Stored("Par_MaxB_7"))
                End Sub)
     End Sub
 End Class

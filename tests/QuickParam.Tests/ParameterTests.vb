@@ -74,6 +74,11 @@ Public Class ParameterTests
                    Assert.Contains(Text.Encoding.ASCII.GetString(hardware).TrimEnd(Chr(0)), main.txtHardwareInfos.Text)
                    Dim made = Ui.Memory()("D7 01 00")
                    Assert.EndsWith(New Date(2000 + made(2), made(1), made(0)).ToString("MMM dd yyyy", Globalization.CultureInfo.InvariantCulture), main.txtHardwareInfos.Text)
+                   ' An unprogrammed unit's month 0 reads as January.
+                   functions.WriteData("ProdDate", New functions.WriteType With {.val1 = 15, .val2 = 0, .val3 = 24})
+                   Assert.Equal(0, Job(main, "read_overview_daten"))
+                   Assert.EndsWith("Jan 15 2024", main.txtHardwareInfos.Text)
+                   functions.WriteProductionDate()
                End Sub)
     End Sub
 
@@ -130,6 +135,28 @@ Public Class ParameterTests
                    Assert.Equal(2, Job(main, "read_overview_daten"))
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Timeout Error by Read!"))
                    Assert.Equal("2 read Errors", main.ToolStripStatusLabel3.Text)
+                   ' The date, the serial and the production number are each counted when not echoed.
+                   main.txtSerialNumber.Text = "9600100257"
+                   main.txtProductionNumber.Text = "4242"
+                   Assert.Equal(3, Job(main, "write_overview_daten"))
+                   Assert.Equal("3 write Errors", main.ToolStripStatusLabel3.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub TransferOnAPortThatCannotOpenCountsAsAnError()
+        Ui.Run(Sub()
+                   Dim main = Ui.OpenMain()
+                   ' As when the adapter is unplugged after it was chosen.
+                   main.SerialPort1.PortName = "/dev/ttyUSB7"
+                   For Each section In {"overview", "system", "application", "pwmoutput", "pwmoptions", "pwmfilterslope", "analogoutput", "analoginput", "canbus"}
+                       Ui.Messages.Clear()
+                       Assert.Equal(1, Job(main, "read_" & section & "_daten"))
+                       Assert.Equal("1 read Error", main.ToolStripStatusLabel3.Text)
+                       Assert.Contains(Ui.Messages, Function(m) m.Contains("Error occurred, please try again!"))
+                   Next
+                   Assert.Equal(1, Job(main, "write_overview_daten"))
+                   Assert.Equal("1 write Error", main.ToolStripStatusLabel3.Text)
                End Sub)
     End Sub
 End Class

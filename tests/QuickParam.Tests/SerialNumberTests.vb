@@ -58,6 +58,8 @@ Public Class SerialNumberTests
                    Assert.Equal("", main.txtSystemAdd.Text)
                    main.txtSerialNumber.Text = "96001"
                    Assert.False(main.pbxDip.Visible)
+                   functions.ProcessSerial("9996247292")
+                   Assert.Equal({"7", "255"}, {main.txtSystemAdd.Text, main.txtOEMCode.Text})
                End Sub)
     End Sub
 End Class
