@@ -274,7 +274,8 @@ Partial Public Class Form1
 
                             n_tmp = InStr(1, text_line, "- ")
                             ' The key ends at the first tab after "- ". A line with "(" but no "-
-                            ' " or no tab gives a bad length for Mid and throws, ending at import_end.
+                            ' " or no tab gives a bad length for Mid and throws, ending at
+                            ' import_end.
                             k = InStr(n_tmp, text_line, vbTab)
                             temp_str1 = Trim(Mid(text_line, n_tmp + 2, k - n_tmp - 2))
                             temp_str1 = temp_str1.Replace(vbTab, "")

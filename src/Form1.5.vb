@@ -220,7 +220,8 @@ L1:
 
             ' Controls.Find searches only the direct children of TabPage6, and the (0) index
             ' throws if no control has that exact name. That error jumps to L0, counts as a failure
-            ' and ends the whole read. For i = 7 this looks up "txtDitherChannel7" and reads "Dither_7".
+            ' and ends the whole read. For i = 7 this looks up "txtDitherChannel7" and reads
+            ' "Dither_7".
             If read_single_param(CType(TabPage6.Controls.Find("txtDitherChannel" + Trim(Format(i, "")), False)(0), TextBox), "Dither_" + Trim(Format(i, ""))) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then

@@ -49,8 +49,9 @@ Partial Public Class Form1
                             End If
                         End If
                     End If
-                    ' Reached when a line has no round brackets, no value in square brackets or names no
-                    ' existing control. The square-bracket text then becomes the section heading.
+                    ' Reached when a line has no round brackets, no value in square brackets or
+                    ' names no existing control. The square-bracket text then becomes the section
+                    ' heading.
                     Index1 = InStr(1, MyInput, "[") ' index of opening square bracket
                     If Index1 > 0 Then
                         Index2 = InStr(1, MyInput, "]") ' index of closing square bracket

@@ -4,8 +4,8 @@ Imports System.Math
 Public Module functions
 
     ''' <summary>
-    ''' Milliseconds from the system's monotonic clock, in 64 bits, so that it never wraps and an end
-    ''' time that Delay_ms adds to it is always reached.
+    ''' Milliseconds from the system's monotonic clock, in 64 bits, so that it never wraps and
+    ''' an end time that Delay_ms adds to it is always reached.
     ''' </summary>
     Function GetTickCount() As Long
         Return Stopwatch.GetTimestamp() \ (Stopwatch.Frequency \ 1000)
