@@ -455,9 +455,9 @@ Module EmpfParam
         ValueFound_DCOut = False
         ' System is tried first, so a value matching both System and a later group always yields
         ' the System result.
-        Dim Results_Sytem = SelectValues_System(StringVal, StringType)
+        Dim Results_System = SelectValues_System(StringVal, StringType)
         If ValueFound_System Then
-            Return Results_Sytem
+            Return Results_System
         Else
             Dim Results_PWMChan = SelectValues_PWMChan(StringVal, StringType)
             If ValueFound_PWMChan Then
@@ -478,7 +478,7 @@ Module EmpfParam
                             ' When no group matches, the System result is returned even though its
                             ' flag is False. Callers can tell this case apart only by checking the
                             ' ValueFound flags.
-                            Return Results_Sytem
+                            Return Results_System
                         End If
                     End If
                 End If

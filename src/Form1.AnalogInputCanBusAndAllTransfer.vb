@@ -293,16 +293,16 @@ exit_all:
 
     Private Sub FactInitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FactInitToolStripMenuItem.Click
         Dim resultatOfFactInit As Object
-        Dim strVersion As String
+        Dim strWarning As String
         If COMPORT.SelectedIndex = -1 Or COMBAUDRATE.SelectedIndex = -1 Then
             MsgBox("Please set com-Port (com-Port Number AND Baudrate) !", MsgBoxStyle.OkOnly, "No com-Port Setting ...")
             Exit Sub
         End If
 
-        strVersion = "All Parameters of Hardware will be deleted und replaced by factory setting." & _
+        strWarning = "All Parameters of Hardware will be deleted und replaced by factory setting." & _
                                     vbCrLf & "All calibrations will be lost!!!" & vbCrLf & "Do you really want?"
 
-        resultatOfFactInit = MsgBox(strVersion, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Attention !!!")
+        resultatOfFactInit = MsgBox(strWarning, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Attention !!!")
 
 
         ' Anything other than Yes leaves the device untouched.

@@ -22,7 +22,7 @@ Partial Public Class Form1
             If OpenFileDialog1.FileName <> "" Then
                 Dim objreader As New System.IO.StreamReader(OpenFileDialog1.FileName)
                 Dim TabControlName As String = "" ' name of tab in v4 format
-                Dim MyInput, ThisOne, Value As String
+                Dim MyInput, ControlName, Value As String
                 Dim Index1, Index2 As Integer
                 Do While objreader.Peek() >= 0
                     MyInput = objreader.ReadLine()
@@ -32,12 +32,12 @@ Partial Public Class Form1
                         Index2 = InStr(1, MyInput, ")") ' index of closing bracket
                         ' Mid is 1-based. For "(txtA)[5]", Index1 is 1 and Index2 is 6, so
                         ' Mid(MyInput, 2, 4) gives "txtA".
-                        ThisOne = Mid(MyInput, Index1 + 1, Index2 - Index1 - 1) ' control name
+                        ControlName = Mid(MyInput, Index1 + 1, Index2 - Index1 - 1) ' control name
                         Index1 = InStr(1, MyInput, "[") ' index of opening square bracket
                         Index2 = InStr(1, MyInput, "]") ' index of closing square bracket
                         Value = Mid(MyInput, Index1 + 1, Index2 - Index1 - 1) ' value
                         ' Set control value 
-                        Dim ctrls As Object = Controls.Find(ThisOne, True)
+                        Dim ctrls As Object = Controls.Find(ControlName, True)
                         ' Find also searches nested controls, and only the first match receives
                         ' the value.
                         If ctrls.Length Then

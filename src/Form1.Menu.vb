@@ -178,7 +178,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ParameterSettingsOfPRITEVIOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParameterSettingsOfNBBToolStripMenuItem.Click
+    Private Sub ParameterSettingsOfNBBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParameterSettingsOfNBBToolStripMenuItem.Click
         Dim cnt_all As Integer = 0
         Dim r_value As Object
         Dim cnt_write As Long = 0

@@ -7,9 +7,9 @@ Partial Public Class Form1
         ' and the message shown.
         On Error GoTo L1
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ' There is one progress step per parameter below, 20 in all. If a parameter is added
         ' without raising Maximum, the last increment goes past it. The bar then raises an error
@@ -23,7 +23,7 @@ Partial Public Class Form1
 
         ' A failed parameter only adds to the count, and the sequence goes on with the next one.
         ' Only a cancel stops it early.
-        If Not read_single_param(txtSystemAdd, "SysAdd") Then fault_tempra = fault_tempra + 1
+        If Not read_single_param(txtSystemAdd, "SysAdd") Then error_counter = error_counter + 1
 
         ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -33,116 +33,116 @@ Partial Public Class Form1
 
         Else
 
-            If Not read_single_param(txtOEMCode, "Oem") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtOEMCode, "Oem") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtFreqBand, "FreqBand") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtFreqBand, "FreqBand") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtTransPower, "TransmitPower") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtTransPower, "TransmitPower") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtFreqComp, "FreqComp") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtFreqComp, "FreqComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtGainComp, "GainComp") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtGainComp, "GainComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtPhaseComp, "PhaseComp") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtPhaseComp, "PhaseComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtChnNr, "ChannelNo") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtChnNr, "ChannelNo") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtChnStart, "ChannelStart") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtChnStart, "ChannelStart") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtChnStop, "ChannelStop") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtChnStop, "ChannelStop") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtChnBlockStart, "ChannelBStart") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtChnBlockStart, "ChannelBStart") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtChnBlockStop, "ChannelBStop") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtChnBlockStop, "ChannelBStop") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtSquelchTime, "SquelshTime") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtSquelchTime, "SquelshTime") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtTelegramTime, "TelegramTime") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtTelegramTime, "TelegramTime") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtEmergTime, "TimeNotAus") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtEmergTime, "TimeNotAus") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtRSSI, "RSSIThreshold") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtRSSI, "RSSIThreshold") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
 
-            If Not read_single_param(txtBDDS, "BDDS_Release") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtBDDS, "BDDS_Release") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtRadioBaudrate, "RadioBaudRate") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtRadioBaudrate, "RadioBaudRate") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtTranceiverMode, "TranscMode") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtTranceiverMode, "TranscMode") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not read_single_param(txtSBD, "value19") Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(txtSBD, "value19") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -150,11 +150,11 @@ Partial Public Class Form1
 
         End If
 L1:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
+        If Err.Number <> 0 Then error_counter = error_counter + 1
 
         ' The port is closed whenever at least one parameter failed, even if every later one
         ' succeeded.
-        If fault_tempra > 0 Then
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -168,11 +168,11 @@ L1:
 
         ' The return value and this report both carry the failure count. Parameters skipped by a
         ' cancel are not counted, so 0 does not prove every parameter was transferred.
-        get_result(fault_tempra, "read")
+        get_result(error_counter, "read")
 
         EnableAllKeys()
 
-        Return fault_tempra
+        Return error_counter
 
     End Function
 
@@ -180,9 +180,9 @@ L1:
 
         On Error GoTo L1
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ' This Maximum must equal the number of write steps below, currently 20.
         ToolStripProgressBar1.Maximum = 20
@@ -192,7 +192,7 @@ L1:
         ' WriteProductionDate has run.
         DisableAllKeys()
 
-        If Not write_single_param(txtSystemAdd, "SysAdd") Then fault_tempra = fault_tempra + 1
+        If Not write_single_param(txtSystemAdd, "SysAdd") Then error_counter = error_counter + 1
 
         ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -200,115 +200,115 @@ L1:
 
         Else
 
-            If Not write_single_param(txtOEMCode, "Oem") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtOEMCode, "Oem") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtFreqBand, "FreqBand") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtFreqBand, "FreqBand") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtTransPower, "TransmitPower") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtTransPower, "TransmitPower") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtFreqComp, "FreqComp") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtFreqComp, "FreqComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtGainComp, "GainComp") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtGainComp, "GainComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtPhaseComp, "PhaseComp") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtPhaseComp, "PhaseComp") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtChnNr, "ChannelNo") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtChnNr, "ChannelNo") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtChnStart, "ChannelStart") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtChnStart, "ChannelStart") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtChnStop, "ChannelStop") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtChnStop, "ChannelStop") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtChnBlockStart, "ChannelBStart") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtChnBlockStart, "ChannelBStart") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtChnBlockStop, "ChannelBStop") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtChnBlockStop, "ChannelBStop") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtSquelchTime, "SquelshTime") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtSquelchTime, "SquelshTime") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtTelegramTime, "TelegramTime") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtTelegramTime, "TelegramTime") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtEmergTime, "TimeNotAus") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtEmergTime, "TimeNotAus") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtRSSI, "RSSIThreshold") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtRSSI, "RSSIThreshold") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtBDDS, "BDDS_Release") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtBDDS, "BDDS_Release") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtRadioBaudrate, "RadioBaudRate") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtRadioBaudrate, "RadioBaudRate") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtTranceiverMode, "TranscMode") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtTranceiverMode, "TranscMode") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then GoTo L1
 
-            If Not write_single_param(txtSBD, "value19") Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(txtSBD, "value19") Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -317,8 +317,8 @@ L1:
         End If
 
 L1:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
-        If fault_tempra > 0 Then
+        If Err.Number <> 0 Then error_counter = error_counter + 1
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -328,11 +328,11 @@ L1:
 
         ToolStripProgressBar1.Value = 0
 
-        get_result(fault_tempra, "write")
+        get_result(error_counter, "write")
 
         ' The result is stored in the function name and returned at the end, with
         ' WriteProductionDate running in between.
-        write_system_daten = fault_tempra
+        write_system_daten = error_counter
 
         ' This runs after every system write, including one with failures, one after CloseRS232,
         ' and one stopped by a cancel.
@@ -348,9 +348,9 @@ L1:
 
         On Error GoTo L0
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ' There is one step per application parameter, 16 in all, matching n = 0 To 15.
         ToolStripProgressBar1.Maximum = 16
@@ -362,7 +362,7 @@ L1:
 
             ' Text boxes are numbered from 1 but the device keys from 0. So n = 0 pairs
             ' txtApplParam1 with AppliPar_0, and n = 15 pairs txtApplParam16 with AppliPar_15.
-            If Not read_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -373,9 +373,9 @@ L1:
         Next
 
 L0:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
+        If Err.Number <> 0 Then error_counter = error_counter + 1
 
-        If fault_tempra > 0 Then
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -385,11 +385,11 @@ L0:
 
         ToolStripProgressBar1.Value = 0
 
-        get_result(fault_tempra, "read")
+        get_result(error_counter, "read")
 
         EnableAllKeys()
 
-        Return fault_tempra
+        Return error_counter
 
     End Function
 
@@ -397,9 +397,9 @@ L0:
 
         On Error GoTo L0
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ToolStripProgressBar1.Maximum = 16
         ToolStripProgressBar1.Value = 0
@@ -409,7 +409,7 @@ L0:
         For n = 0 To 15
             ' This uses the same offset as the read. Box txtApplParam(n + 1) is written under key
             ' AppliPar_n, e.g. txtApplParam1 goes to AppliPar_0.
-            If Not write_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -418,9 +418,9 @@ L0:
 
 
 L0:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
+        If Err.Number <> 0 Then error_counter = error_counter + 1
 
-        If fault_tempra > 0 Then
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -430,9 +430,9 @@ L0:
 
         ToolStripProgressBar1.Value = 0
 
-        get_result(fault_tempra, "write")
+        get_result(error_counter, "write")
 
-        write_application_daten = fault_tempra
+        write_application_daten = error_counter
 
         ' As in write_system_daten, this runs whatever the failure count, and after the port may
         ' already have been closed.
@@ -448,9 +448,9 @@ L0:
 
         On Error GoTo L0
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ' 20 channels times four values (MinA, MaxA, MinB, MaxB) gives 80 steps.
         ToolStripProgressBar1.Maximum = 80
@@ -464,7 +464,7 @@ L0:
             ' txtMinAChannel3 from Par_MinA_3. Find searches only the direct children of TabPage4.
             ' If no box matches, the (0) index raises an error and control jumps to L0, which counts
             ' it as a failure.
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -472,19 +472,19 @@ L0:
             ' channels untouched.
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -493,9 +493,9 @@ L0:
         Next
 
 L0:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
+        If Err.Number <> 0 Then error_counter = error_counter + 1
 
-        If fault_tempra > 0 Then
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -505,11 +505,11 @@ L0:
 
         ToolStripProgressBar1.Value = 0
 
-        get_result(fault_tempra, "read")
+        get_result(error_counter, "read")
 
         EnableAllKeys()
 
-        Return fault_tempra
+        Return error_counter
 
     End Function
 
@@ -517,9 +517,9 @@ L0:
 
         On Error GoTo L0
 
-        Dim fault_tempra As Integer
+        Dim error_counter As Integer
 
-        fault_tempra = 0
+        error_counter = 0
 
         ToolStripProgressBar1.Maximum = 80
         ToolStripProgressBar1.Value = 0
@@ -530,25 +530,25 @@ L0:
 
             ' Box and key share the channel number here too, e.g. n = 3 writes txtMinAChannel3 to
             ' Par_MinA_3.
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then fault_tempra = fault_tempra + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -558,9 +558,9 @@ L0:
         Next
 
 L0:
-        If Err.Number <> 0 Then fault_tempra = fault_tempra + 1
+        If Err.Number <> 0 Then error_counter = error_counter + 1
 
-        If fault_tempra > 0 Then
+        If error_counter > 0 Then
 
             CloseRS232()
 
@@ -570,9 +570,9 @@ L0:
 
         ToolStripProgressBar1.Value = 0
 
-        get_result(fault_tempra, "write")
+        get_result(error_counter, "write")
 
-        write_pwmoutput_daten = fault_tempra
+        write_pwmoutput_daten = error_counter
 
         ' This runs after every PWM write, even when channels failed or the loop was left by a
         ' cancel.

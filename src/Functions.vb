@@ -250,7 +250,7 @@ Public Module functions
     ''' </summary>
     Public Sub CRC_Check(ByVal Daten As Byte)
         Dim kTemp As Long
-        Dim kDummy As Long
+        Dim kNewCrc As Long
 
         Dim pBerechneteTabelleCRC() As Long
         ReDim pBerechneteTabelleCRC(255)
@@ -534,15 +534,15 @@ Public Module functions
         ' The dropped top byte, crc(5), Xor the data byte picks the table entry, so each call is
         ' one MSB-first table step: new = table(top Xor data) Xor (old shifted left 8). From a
         ' zero register, the first step simply returns the table entry at index Daten.
-        kDummy = pBerechneteTabelleCRC((crc(5) And &HFF) Xor Daten) Xor kTemp
+        kNewCrc = pBerechneteTabelleCRC((crc(5) And &HFF) Xor Daten) Xor kTemp
 
         ' Each byte is masked back to 0..255. "/" gives a Double, which is exact here because the
         ' bits below each byte were masked off, and And &HFF turns it back into a Long and strips
         ' the sign extension from the top byte.
-        crc(2) = (kDummy And &HFF)
-        crc(3) = ((kDummy And &HFF00) / &H100) And &HFF
-        crc(4) = ((kDummy And &HFF0000) / &H10000) And &HFF
-        crc(5) = ((kDummy And &HFF000000) / &H1000000) And &HFF
+        crc(2) = (kNewCrc And &HFF)
+        crc(3) = ((kNewCrc And &HFF00) / &H100) And &HFF
+        crc(4) = ((kNewCrc And &HFF0000) / &H10000) And &HFF
+        crc(5) = ((kNewCrc And &HFF000000) / &H1000000) And &HFF
     End Sub
 
     ''' <summary>
@@ -581,7 +581,7 @@ Public Module functions
     ''' number. Returns False only when "Error" is shown.
     ''' </summary>
     Public Function read_single_param(ByVal TheTextBox As TextBox, ByVal ParamName As String) As Boolean
-        Dim RecFeedbackSingeParam As FeedbackType
+        Dim RecFeedbackSingleParam As FeedbackType
         Dim param_value As Long
         Dim ArrNr, ElemNr, AckValRead
 
@@ -590,16 +590,16 @@ Public Module functions
         ElemNr = EmpfParam.SelectValues(ParamName, "ElemNr")
         AckValRead = EmpfParam.SelectValues(ParamName, "AckValRead")
 
-        RecFeedbackSingeParam = SendData(P_READ, ArrNr, ElemNr, 0, 0, AckValRead, 1)
-        If (RecFeedbackSingeParam.no_error And (RecFeedbackSingeParam.ack_val = EmpfParam.SelectValues(ParamName, "AckValRead"))) Then
+        RecFeedbackSingleParam = SendData(P_READ, ArrNr, ElemNr, 0, 0, AckValRead, 1)
+        If (RecFeedbackSingleParam.no_error And (RecFeedbackSingleParam.ack_val = EmpfParam.SelectValues(ParamName, "AckValRead"))) Then
             ' Reply byte 6 is the high byte and byte 5 the low byte: 1 and 2 give 258.
-            param_value = RecFeedbackSingeParam.high_val * 256 + RecFeedbackSingeParam.low_val
+            param_value = RecFeedbackSingleParam.high_val * 256 + RecFeedbackSingleParam.low_val
             TheTextBox.Text = Format(param_value)
             read_single_param = True
         Else
             ' SendData fills ack_val only when both the reply key and the ack match. Any failed
             ' read therefore arrives here with ack_val 0 and counts as success, with an empty box.
-            If (RecFeedbackSingeParam.ack_val = 0) Then
+            If (RecFeedbackSingleParam.ack_val = 0) Then
                 TheTextBox.Text = ""
                 read_single_param = True
             Else
@@ -833,7 +833,7 @@ Public Module functions
 
 
     Public Function write_single_param(ByVal TheTextBox As TextBox, ByVal ParamName As String) As Boolean
-        Dim RecFeedbackSingeParam As FeedbackType
+        Dim RecFeedbackSingleParam As FeedbackType
         Dim SendValues As WriteType
         Dim CalFkt As FourValsType
 
@@ -1505,14 +1505,13 @@ Public Module functions
             Return False
         End If
 
-        ' tmpstr_b holds the address as four hex digits, high pair first. So highval_byte receives
-        ' the low byte and lowval_byte the high byte. Passed in SendData's ValLowByte, ValHighByte
-        ' order, they land low byte first in the frame. Example: 12345 = &H3039 sends &H39, then
-        ' &H30.
-        highval_byte = Val("&H" & Mid(tmpstr_b, 3, 2))
-        lowval_byte = Val("&H" & Mid(tmpstr_b, 1, 2))
+        ' tmpstr_b holds the address as four hex digits, high pair first, so the low byte is the
+        ' second pair. SendData puts ValLowByte first in the frame. Example: 12345 = &H3039 sends
+        ' &H39, then &H30.
+        lowval_byte = Val("&H" & Mid(tmpstr_b, 3, 2))
+        highval_byte = Val("&H" & Mid(tmpstr_b, 1, 2))
 
-        fb_send_data = SendData(P_WRITE, 0, 0, highval_byte, lowval_byte, 6, 1) 'Grunddaten, Frist Call
+        fb_send_data = SendData(P_WRITE, 0, 0, lowval_byte, highval_byte, 6, 1) 'Grunddaten, Frist Call
 
         If (fb_send_data.no_error And (fb_send_data.ack_val = 6)) Then
 
@@ -1525,10 +1524,10 @@ Public Module functions
         ' Each write must return ack 6 and echo its bytes, and a failed first write returns before
         ' the second is sent.
         Delay_ms(150)
-        highval_byte = Val("&H" & Mid(tmpstr_a, 1, 2))
-        lowval_byte = 0
+        lowval_byte = Val("&H" & Mid(tmpstr_a, 1, 2))
+        highval_byte = 0
 
-        fb_send_data = SendData(P_WRITE, 0, 1, highval_byte, lowval_byte, 6, 1)  ' Grunddaten, Second Call
+        fb_send_data = SendData(P_WRITE, 0, 1, lowval_byte, highval_byte, 6, 1)  ' Grunddaten, Second Call
 
         If (fb_send_data.no_error And (fb_send_data.ack_val = 6)) Then
 
@@ -1754,7 +1753,7 @@ Public Module functions
     ''' </summary>
     Public Sub ProcessSerial(ByVal Serial As String)
         Dim tString, HiTemp, LoTemp As String
-        Dim innerString, intstr As String
+        Dim LoBits, HiBits As String
         Dim Addy As Long
         Dim DipText As String = ""
 
@@ -1773,14 +1772,14 @@ Public Module functions
         LoTemp = Trim(Mid(tString, 9, 8))
         ' Each byte is reversed so that bit 0 comes first: for 258, Hi shows 10000000 and Lo shows
         ' 01000000.
-        intstr = StrReverse(HiTemp)
-        innerString = StrReverse(LoTemp)
+        HiBits = StrReverse(HiTemp)
+        LoBits = StrReverse(LoTemp)
 
         DipText = "Lo:  "
-        DipText = DipText & innerString
+        DipText = DipText & LoBits
         DipText = DipText & vbNewLine
         DipText = DipText & "Hi:  "
-        DipText = DipText & intstr
+        DipText = DipText & HiBits
         Form1.txtDipVals.Text = DipText
 
 
@@ -1812,9 +1811,9 @@ Public Module functions
         ProdGrpLong = Left(serial_addy_short, 2)
         ' Families 96, 48 and 45 carry the address as plain digits 6 to 10, limited to 65535.
         If (ProdGrpLong = "96") Or (ProdGrpLong = "48") Or (ProdGrpLong = "45") Then
-            Dim returnString As Long
-            returnString = Val(Right(Serial, 5))
-            If returnString > 65535 Then
+            Dim addressValue As Long
+            addressValue = Val(Right(Serial, 5))
+            If addressValue > 65535 Then
                 Return ""
             Else
                 Return Val(Right(Serial, 5))

@@ -64,7 +64,7 @@ Public Class ParameterFileTests
                    main.txtSerialNumber.Text = "9600100257"
                    Dim exported = Export(main)
                    Ui.AnswerFile(main.OpenFileDialog1, exported)
-                   Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
+                   Job(main, "ParameterSettingsOfNBBToolStripMenuItem_Click", main, EventArgs.Empty)
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("All Values in Device were writed!"))
                    Assert.Equal("write OK", main.ToolStripStatusLabel3.Text)
                    Assert.Equal({"257", "1", "120", "850", "5", "3", "96", "250"},
@@ -75,14 +75,14 @@ Public Class ParameterFileTests
                    File.WriteAllText(exported, File.ReadAllText(exported).Replace("[850]", "[851]"))
                    Ui.Messages.Clear()
                    Ui.AnswerFile(main.OpenFileDialog1, exported)
-                   Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
+                   Job(main, "ParameterSettingsOfNBBToolStripMenuItem_Click", main, EventArgs.Empty)
                    Assert.Contains(Ui.Messages, Function(m) m.Contains("Wrong File Format from PRITEVIO Parameter Settings!"))
                    Assert.Equal("850", Ui.Stored("Par_MaxB_7"))
 
                    ' A value the digit sum cannot take ends the load with an error, the keys enabled again.
                    File.WriteAllText(exported, File.ReadAllText(exported).Replace("[851]", "[-851]"))
                    Ui.AnswerFile(main.OpenFileDialog1, exported)
-                   Job(main, "ParameterSettingsOfPRITEVIOToolStripMenuItem_Click", main, EventArgs.Empty)
+                   Job(main, "ParameterSettingsOfNBBToolStripMenuItem_Click", main, EventArgs.Empty)
                    Assert.Equal("1 write Error", main.ToolStripStatusLabel3.Text)
                    Assert.True(main.Enabled)
                    Assert.Equal("850", Ui.Stored("Par_MaxB_7"))
