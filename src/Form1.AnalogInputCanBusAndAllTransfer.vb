@@ -98,9 +98,6 @@ exit_function:
 
         ToolStripProgressBar1.Value = 0
         get_result(fehlerzaehler, "write")  'Resultat der geschriebenen Daten anzeigen und Alarm auslösen
-        ' The count is copied before WriteProductionDate runs, so the value returned covers only
-        ' the analog input parameters.
-        Dim errorcount As Integer = fehlerzaehler
 
         ' The production date is written after every write section, even after errors or a cancel.
         ' Its outcome is not part of the returned count.
@@ -108,7 +105,7 @@ exit_function:
 
         EnableAllKeys()           'Buttons und Menüaufrufe aktivieren
 
-        Return errorcount
+        Return fehlerzaehler
 
     End Function
 
@@ -174,14 +171,13 @@ exit_function:
 
         ToolStripProgressBar1.Value = 0
         get_result(fehlerzaehler, "write")  'Resultat der geschriebenen Daten anzeigen und Alarm auslösen
-        Dim errorcount As Integer = fehlerzaehler
 
         ' The production date is written after every write section, even after errors or a cancel.
         ' Its outcome is not part of the returned count.
         WriteProductionDate()       'Productions-Date schreiben
 
         EnableAllKeys()           'Buttons und Menüaufrufe aktivieren
-        Return errorcount
+        Return fehlerzaehler
     End Function
 
     Private Sub BT_ReadAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ReadAll.Click

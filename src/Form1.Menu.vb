@@ -64,7 +64,6 @@ Partial Public Class Form1
     End Sub
     Public Sub DrawDip(ByVal lngAddress As Long)
 
-        Dim dip_str As String
         Dim bm As New Bitmap(pbxDip.Width, pbxDip.Height)
         Dim g As Graphics = Graphics.FromImage(bm)
         Dim i As Integer
@@ -90,13 +89,7 @@ Partial Public Class Form1
         ' Addresses of 65536 or more draw nothing and leave the visibility of txtDipVals and
         ' pbxDip unchanged.
         If lngAddress < 65536 Then
-            dip_str = ""
             For i = 0 To 7
-                If BitTest(lngAddress, i) Then
-                    dip_str = "1" + dip_str
-                Else
-                    dip_str = "0" + dip_str
-                End If
                 ' Each switch is one vertical line split at half height. A blue upper half means
                 ' the bit is set; a blue lower half means it is clear.
                 If BitTest(lngAddress, i) Then
@@ -106,21 +99,15 @@ Partial Public Class Form1
                     myPen = New Pen(Color.Gray, 5)
                     myPen2 = New Pen(Color.Blue, 5)
                 End If
-                g.DrawLine(myPen, (curwidth * i) + 2, 0, (curwidth * (i + 0)) + 2, CInt(ywidth / 2))
-                g.DrawLine(myPen2, (curwidth * i) + 2, CInt(ywidth / 2), (curwidth * (i + 0)) + 2, ywidth)
+                g.DrawLine(myPen, (curwidth * i) + 2, 0, (curwidth * i) + 2, CInt(ywidth / 2))
+                g.DrawLine(myPen2, (curwidth * i) + 2, CInt(ywidth / 2), (curwidth * i) + 2, ywidth)
                 myPen.Dispose()
                 myPen2.Dispose()
             Next i
 
-            dip_str = ""
             ' The high bank is drawn in columns 10..17 and tests bits 8..15 (n - 2). Columns 8 and
             ' 9 stay empty as the gap.
             For n = 10 To 16 + 2 - 1
-                If BitTest(lngAddress, n - 2) Then
-                    dip_str = "1" + dip_str
-                Else
-                    dip_str = "0" + dip_str
-                End If
                 If BitTest(lngAddress, n - 2) Then
                     myPen = New Pen(Color.Blue, 5)
                     myPen2 = New Pen(Color.Gray, 5)
@@ -128,8 +115,8 @@ Partial Public Class Form1
                     myPen = New Pen(Color.Gray, 5)
                     myPen2 = New Pen(Color.Blue, 5)
                 End If
-                g.DrawLine(myPen, (curwidth * n) + 2, 0, (curwidth * (n + 0)) + 2, CInt(ywidth / 2))
-                g.DrawLine(myPen2, (curwidth * n) + 2, CInt(ywidth / 2), (curwidth * (n + 0)) + 2, ywidth)
+                g.DrawLine(myPen, (curwidth * n) + 2, 0, (curwidth * n) + 2, CInt(ywidth / 2))
+                g.DrawLine(myPen2, (curwidth * n) + 2, CInt(ywidth / 2), (curwidth * n) + 2, ywidth)
                 myPen.Dispose()
                 myPen2.Dispose()
             Next n
@@ -146,7 +133,7 @@ Partial Public Class Form1
         ' The mask is built as a Double power of two and converted, so b = 3 gives 8. Any nonzero
         ' masked result counts as set.
         val = CLng(2 ^ b)
-        BitTest = IIf((v And val) > 0, True, False)
+        BitTest = (v And val) > 0
 
     End Function
 

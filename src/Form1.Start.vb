@@ -121,9 +121,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim ch_serial_port As Short = 0
         Dim ch_baudrate As Short = 0
-        Dim i, k As Integer
+        Dim i As Integer
         Dim str_temp As String
-        Dim i_temp As Integer
         Dim licence_org As String
 
         TabControl1.Height = 401
@@ -213,10 +212,9 @@ Partial Public Class Form1
 
         If File.Exists(License.file_name) Then
             licence_org = get_licence_from_init_file(License.file_name)
-            k = 8
-            ' Runs from the last code down to the first so that removing tab page k never shifts
-            ' the index of a tab still to be checked; k equals i on every pass.
-            For i = k To 0 Step -1
+            ' Runs from the last code down to the first so that removing tab page i never shifts
+            ' the index of a tab still to be checked.
+            For i = 8 To 0 Step -1
                 ' Each tab has a two-character code in the licence: tab 0 uses characters 1–2, tab
                 ' 1 uses 3–4, and tab 8 uses 17–18.
                 str_temp = Mid(licence_org, i * 2 + 1, 2)
@@ -224,8 +222,7 @@ Partial Public Class Form1
                 ' code found in License.license_1 leaves the tab unchanged. Any other code removes
                 ' the tab.
                 If InStr(License.license_2, str_temp) <> 0 Then
-                    i_temp = i
-                    Select Case i_temp
+                    Select Case i
                         Case 0
                             BT_WriteOverview.Enabled = 0 'Only read allowed
                         Case 1
@@ -252,9 +249,9 @@ Partial Public Class Form1
                     ' too.
                     ' The page is disabled first, so its buttons report Enabled = False and
                     ' "Read all" and "Write all" pass it by.
-                    TabControl1.TabPages(k).Enabled = False
-                    TabControl1.TabPages.RemoveAt(k)   ' no access at all
-                    Select Case k
+                    TabControl1.TabPages(i).Enabled = False
+                    TabControl1.TabPages.RemoveAt(i)   ' no access at all
+                    Select Case i
                         Case 0
                             BT_WriteOverview.Enabled = False 'No write allowed
                         Case 1
@@ -275,7 +272,6 @@ Partial Public Class Form1
                             BT_WriteCANBus.Enabled = False
                     End Select
                 End If
-                k = k - 1
             Next
             ' A removed selected tab leaves the page now in its place hidden, so the first page is
             ' selected again to show it.
@@ -709,9 +705,8 @@ error_in_write_overview_daten:
         End If
         ToolStripProgressBar1.Value = 0
         get_result(error_counter, "write")
-        Dim temp_counter As Integer = error_counter
         EnableAllKeys()
-        Return temp_counter
+        Return error_counter
     End Function
 
 End Class

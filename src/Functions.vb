@@ -562,16 +562,10 @@ Public Module functions
         ' Reply bytes 16 and 17 must equal the low two CRC bytes.
         If crc(2) = strRxInputBuffer(16) Then
             If crc(3) = strRxInputBuffer(17) Then
-                If crc(3) = strRxInputBuffer(17) Then
-                    If crc(3) = strRxInputBuffer(17) Then
-                        Evaluate_CRC = True
-                        For n = 1 To 15
-                            InDat(n) = strRxInputBuffer(n)
-                        Next
-                    Else
-                        Evaluate_CRC = False
-                    End If
-                End If
+                Evaluate_CRC = True
+                For n = 1 To 15
+                    InDat(n) = strRxInputBuffer(n)
+                Next
             End If
         End If
     End Function
@@ -614,7 +608,7 @@ Public Module functions
     ''' with key C3 and the expected ack, and a write must also echo both value bytes.
     ''' </summary>
     Public Function SendData(ByVal ParWrite As Integer, ByVal ArrNr As Integer, ByVal ElemNr As Integer, ByVal ValLowByte As Integer, ByVal ValHighByte As Integer, ByVal AckVal As Integer, ByVal SendCycles As Integer) As FeedbackType
-        Dim fb_send_data, fb_receive_data As FeedbackType
+        Dim fb_receive_data As FeedbackType
         Dim n As Integer
 
         n = 0
@@ -650,7 +644,7 @@ Public Module functions
         ' reply is checked. SendCycles 2 sends the frame twice.
         If SendCycles > 1 Then
             Do While n < SendCycles - 1
-                fb_send_data = SendData(ParWrite, ArrNr, ElemNr, ValLowByte, ValHighByte, AckVal, 1)
+                SendData(ParWrite, ArrNr, ElemNr, ValLowByte, ValHighByte, AckVal, 1)
                 n = n + 1
             Loop
         End If
@@ -833,7 +827,6 @@ Public Module functions
 
 
     Public Function write_single_param(ByVal TheTextBox As TextBox, ByVal ParamName As String) As Boolean
-        Dim RecFeedbackSingleParam As FeedbackType
         Dim SendValues As WriteType
         Dim CalFkt As FourValsType
 
@@ -859,11 +852,8 @@ Public Module functions
                 CalFkt = MakeString2FourVals(Trim(TheTextBox.Text))
                 ' Bytes go out least significant first: 258 is sent as val1 to val4 = 2, 1, 0, 0.
                 SendValues.val1 = CalFkt.intval4
-                CalFkt = MakeString2FourVals(Trim(TheTextBox.Text))
                 SendValues.val2 = CalFkt.intval3
-                CalFkt = MakeString2FourVals(Trim(TheTextBox.Text))
                 SendValues.val3 = CalFkt.intval2
-                CalFkt = MakeString2FourVals(Trim(TheTextBox.Text))
                 SendValues.val4 = CalFkt.intval1
 
                 Return WriteData(ParamName, SendValues)
@@ -906,7 +896,7 @@ Public Module functions
     ''' the wire as OutDat(5..15). Replies are matched by key only, not by ack.
     ''' </summary>
     Public Function SendData2(ByVal ParWrite As Integer, ByVal ArrNr As Integer, ByVal ElemNr As Integer, ByVal SendValues As WriteType, ByVal AckVal As Integer, ByVal KeyParamReq As Integer, ByVal SendCycles As Integer) As FeedbackType
-        Dim fb_send_data, fb_receive_data As FeedbackType
+        Dim fb_receive_data As FeedbackType
         Dim n As Integer
         Dim KeyParamFb As Integer
 
@@ -941,7 +931,7 @@ Public Module functions
 
         If SendCycles > 1 Then
             Do While n < SendCycles - 1
-                fb_send_data = SendData2(ParWrite, ArrNr, ElemNr, SendValues, AckVal, KeyParamReq, 1)
+                SendData2(ParWrite, ArrNr, ElemNr, SendValues, AckVal, KeyParamReq, 1)
                 ' 10 ms pause between repeated frames.
                 Delay_ms(10)
                 n = n + 1
@@ -1021,10 +1011,7 @@ Public Module functions
         Dim n As Integer
         Dim m As Integer
 
-        Dim HFileAvailable As Boolean
         Dim tempstr_a(14) As String
-
-        HFileAvailable = True
 
         Form1.txtHardwareInfos.Text = ""
 
@@ -1336,7 +1323,7 @@ Public Module functions
 
 
     Public Function SendWordData(ByVal ParWrite As Integer, ByVal ArrNr As Integer, ByVal ElemNr As Integer, ByVal ValLowByte As Integer, ByVal ValHighByte As Integer, ByVal AckVal As Integer, ByVal KeyParamReq As Integer, ByVal SendCycles As Integer) As FeedbackType
-        Dim fb_send_data, fb_receive_data As FeedbackType
+        Dim fb_receive_data As FeedbackType
         Dim KeyParamFb As Integer
         Dim n As Integer
 
@@ -1371,7 +1358,7 @@ Public Module functions
 
         If SendCycles > 1 Then
             Do While n < SendCycles - 1
-                fb_send_data = SendWordData(ParWrite, ArrNr, ElemNr, ValLowByte, ValHighByte, AckVal, KeyParamReq, 1)
+                SendWordData(ParWrite, ArrNr, ElemNr, ValLowByte, ValHighByte, AckVal, KeyParamReq, 1)
                 Delay_ms(10)
                 n = n + 1
             Loop
@@ -1540,9 +1527,7 @@ Public Module functions
     End Function
 
     Public Function WriteProductionNr(ByVal tempstr As String) As Boolean
-        Dim highval_byte, lowval_byte As Integer
         Dim projectNr As Long
-        Dim apo As Object
 
         Dim ByteLo, ByteLm, ByteHm, ByteHi, TmpString As String
         Dim val0, val1, val2, val3 As Integer
@@ -1582,8 +1567,7 @@ Public Module functions
         SendValues.val3 = val1
         SendValues.val4 = val0
 
-        apo = WriteData("ProdNr", SendValues)
-        Return apo
+        Return WriteData("ProdNr", SendValues)
 
     End Function
 
@@ -2002,10 +1986,9 @@ Public Module functions
     ''' </summary>
     Public Function SerialToProdGrp(ByVal Serial As String) As String
 
-        Dim serial_short, tempstr As String
+        Dim tempstr As String
 
 
-        serial_short = Left(Serial, 5)
         tempstr = Left(Serial, 2)
         If (tempstr = "96") Or (tempstr = "48") Or (tempstr = "45") Then
             Return tempstr
@@ -2233,7 +2216,6 @@ Public Module functions
 
 
     Public Function ReadProductionDate() As Boolean
-        Dim retval As Integer
         Dim month_letter(11) As String
         Dim month_, day_, year_ As String
         Dim recData As ReadType
@@ -2299,7 +2281,6 @@ Public Module functions
     ''' only when the device echoes those bytes, and the result says whether it was.
     ''' </summary>
     Public Function WriteProductionDate() As Boolean
-        Dim rtr, temp As Object
         Dim datVal As WriteType
         Dim currentDate As Date
         currentDate = Now()
@@ -2308,7 +2289,6 @@ Public Module functions
         ' The year is sent as its last two digits, the range ReadProductionDate expands again.
         datVal.val3 = Mid(currentDate.Year, 3, 2)
         Delay_ms(10)
-        rtr = WriteData("ProdDate", datVal)
-        Return rtr
+        Return WriteData("ProdDate", datVal)
     End Function
 End Module
