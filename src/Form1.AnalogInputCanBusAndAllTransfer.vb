@@ -22,22 +22,22 @@ Partial Public Class Form1
             ' Control names and parameter names must agree per channel. For i = 2 this pairs
             ' txtMaxNChannel2 with Imax_n_2. Renaming a text box in the designer breaks that
             ' lookup.
-            If read_single_param(Me.TabPage8.Controls.Find("txtMaxNChannel" & Trim(Format(i, "")), False)(0), "Imax_n_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If read_single_param(Me.TabPage8.Controls.Find("txtMaxNChannel" & i, False)(0), "Imax_n_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             ' msgbox_rtr is checked after every single parameter, so a cancel stops before the
             ' next transfer. It is not reset here; BT_ReadAll and BT_WriteAll rely on it still
             ' being vbCancel.
             If msgbox_rtr = vbCancel Then Exit For
 
-            If read_single_param(Me.TabPage8.Controls.Find("txtMinNChannel" & Trim(Format(i, "")), False)(0), "Imin_n_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If read_single_param(Me.TabPage8.Controls.Find("txtMinNChannel" & i, False)(0), "Imin_n_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
-            If read_single_param(Me.TabPage8.Controls.Find("txtMinPChannel" & Trim(Format(i, "")), False)(0), "Imin_p_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If read_single_param(Me.TabPage8.Controls.Find("txtMinPChannel" & i, False)(0), "Imin_p_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
-            If read_single_param(Me.TabPage8.Controls.Find("txtMaxPChannel" & Trim(Format(i, "")), False)(0), "Imax_p_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If read_single_param(Me.TabPage8.Controls.Find("txtMaxPChannel" & i, False)(0), "Imax_p_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
@@ -70,19 +70,19 @@ exit_function:
 
         For i = 0 To 3
 
-            If write_single_param(Me.TabPage8.Controls.Find("txtMaxNChannel" & Trim(Format(i, "")), False)(0), "Imax_n_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If write_single_param(Me.TabPage8.Controls.Find("txtMaxNChannel" & i, False)(0), "Imax_n_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
-            If write_single_param(Me.TabPage8.Controls.Find("txtMinNChannel" & Trim(Format(i, "")), False)(0), "Imin_n_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If write_single_param(Me.TabPage8.Controls.Find("txtMinNChannel" & i, False)(0), "Imin_n_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
-            If write_single_param(Me.TabPage8.Controls.Find("txtMinPChannel" & Trim(Format(i, "")), False)(0), "Imin_p_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If write_single_param(Me.TabPage8.Controls.Find("txtMinPChannel" & i, False)(0), "Imin_p_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 
-            If write_single_param(Me.TabPage8.Controls.Find("txtMaxPChannel" & Trim(Format(i, "")), False)(0), "Imax_p_" & Trim(Format(i, ""))) = False Then fehlerzaehler = fehlerzaehler + 1
+            If write_single_param(Me.TabPage8.Controls.Find("txtMaxPChannel" & i, False)(0), "Imax_p_" & i) = False Then fehlerzaehler = fehlerzaehler + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = vbCancel Then Exit For
 

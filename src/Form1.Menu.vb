@@ -41,7 +41,7 @@ Partial Public Class Form1
             SerialToProdGrp(txtSerialNumber.Text)
             ' This reads txtSystemAdd, so it must run after that field is filled. Val turns
             ' non-numeric text into 0.
-            DrawDip(CLng(Val(txtSystemAdd.Text)))
+            DrawDip(Val(txtSystemAdd.Text))
         Else
             txtDipVals.Visible = False
             pbxDip.Visible = False
@@ -244,7 +244,7 @@ Partial Public Class Form1
                 Else
                     ' The progress maximum counts lines with "[", but the bar steps once per line
                     ' with "(".
-                    ToolStripProgressBar1.Maximum = CInt(cnt_all_write)
+                    ToolStripProgressBar1.Maximum = cnt_all_write
                     ToolStripProgressBar1.Value = 0
                     file_read = New System.IO.StreamReader(OpenFileDialog1.FileName)
                     ' Second pass writes. Lines are expected as "(name) - key<TAB>[value]". Only
@@ -254,7 +254,7 @@ Partial Public Class Form1
                         n_tmp = InStr(1, text_line, "(")
                         If n_tmp > 0 Then
                             cnt_write = cnt_write + 1
-                            ToolStripProgressBar1.Value = CInt(cnt_write)
+                            ToolStripProgressBar1.Value = cnt_write
 
                             k = InStr(1, text_line, ")")
                             line_cs_str1 = Mid(text_line, n_tmp + 1, k - n_tmp - 1)

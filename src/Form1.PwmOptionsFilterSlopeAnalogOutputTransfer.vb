@@ -203,7 +203,7 @@ L1:
 
         On Error GoTo L0
         Dim result As Integer
-        Dim i As Object
+        Dim i As Integer
 
         result = 0
 
@@ -222,7 +222,7 @@ L1:
             ' throws if no control has that exact name. That error jumps to L0, counts as a failure
             ' and ends the whole read. For i = 7 this looks up "txtDitherChannel7" and reads
             ' "Dither_7".
-            If read_single_param(CType(TabPage6.Controls.Find("txtDitherChannel" + Trim(Format(i, "")), False)(0), TextBox), "Dither_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage6.Controls.Find("txtDitherChannel" & i, False)(0), "Dither_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
@@ -230,19 +230,19 @@ L1:
 
             ' The text box prefix and the parameter key are separate strings. Each must stay
             ' exactly as written to match its control and its device key.
-            If read_single_param(CType(TabPage6.Controls.Find("txtFilerChannel" + Trim(Format(i, "")), False)(0), TextBox), "Filter_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage6.Controls.Find("txtFilerChannel" & i, False)(0), "Filter_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If read_single_param(CType(TabPage6.Controls.Find("txtPSlopeChannel" + Trim(Format(i, "")), False)(0), TextBox), "PSlope_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage6.Controls.Find("txtPSlopeChannel" & i, False)(0), "PSlope_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If read_single_param(CType(TabPage6.Controls.Find("txtNSlopeChannel" + Trim(Format(i, "")), False)(0), TextBox), "NSlope_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage6.Controls.Find("txtNSlopeChannel" & i, False)(0), "NSlope_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
@@ -267,7 +267,7 @@ L0:
 
         On Error GoTo L0
         Dim result As Integer
-        Dim i As Object
+        Dim i As Integer
 
         result = 0
 
@@ -280,25 +280,25 @@ L0:
 
             ' Same control lookup as the read. A missing text box throws here and ends the write
             ' at L0 before any later channel is sent.
-            If write_single_param(CType(TabPage6.Controls.Find("txtDitherChannel" + Trim(Format(i, "")), False)(0), TextBox), "Dither_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage6.Controls.Find("txtDitherChannel" & i, False)(0), "Dither_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage6.Controls.Find("txtFilerChannel" + Trim(Format(i, "")), False)(0), TextBox), "Filter_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage6.Controls.Find("txtFilerChannel" & i, False)(0), "Filter_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage6.Controls.Find("txtPSlopeChannel" + Trim(Format(i, "")), False)(0), TextBox), "PSlope_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage6.Controls.Find("txtPSlopeChannel" & i, False)(0), "PSlope_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage6.Controls.Find("txtNSlopeChannel" + Trim(Format(i, "")), False)(0), TextBox), "NSlope_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage6.Controls.Find("txtNSlopeChannel" & i, False)(0), "NSlope_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
@@ -325,7 +325,7 @@ L0:
 
         On Error GoTo L0
         Dim result As Integer
-        Dim i As Object
+        Dim i As Integer
 
         result = 0
 
@@ -338,19 +338,19 @@ L0:
 
             ' Analog-output limits live on TabPage7 with the same 20 by 4 layout. Find searches
             ' only that page's direct children.
-            If read_single_param(CType(TabPage7.Controls.Find("txtMinDCChannel" + Trim(Format(i, "")), False)(0), TextBox), "MinDC_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage7.Controls.Find("txtMinDCChannel" & i, False)(0), "MinDC_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If read_single_param(CType(TabPage7.Controls.Find("txtMaxDCChannel" + Trim(Format(i, "")), False)(0), TextBox), "MaxDC_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage7.Controls.Find("txtMaxDCChannel" & i, False)(0), "MaxDC_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If read_single_param(CType(TabPage7.Controls.Find("txtDCTypeChannel" + Trim(Format(i, "")), False)(0), TextBox), "DCType_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage7.Controls.Find("txtDCTypeChannel" & i, False)(0), "DCType_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
@@ -358,7 +358,7 @@ L0:
 
             ' The parameter key is "DC_Null_" while the text box is "txtDCZeroChannel". Renaming
             ' one does not rename the other.
-            If read_single_param(CType(TabPage7.Controls.Find("txtDCZeroChannel" + Trim(Format(i, "")), False)(0), TextBox), "DC_Null_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If read_single_param(TabPage7.Controls.Find("txtDCZeroChannel" & i, False)(0), "DC_Null_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
@@ -383,7 +383,7 @@ L0:
 
         On Error GoTo L0
         Dim result As Integer
-        Dim i As Object
+        Dim i As Integer
 
         result = 0
 
@@ -394,25 +394,25 @@ L0:
 
         For i = 1 To 20
 
-            If write_single_param(CType(TabPage7.Controls.Find("txtMinDCChannel" + Trim(Format(i, "")), False)(0), TextBox), "MinDC_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage7.Controls.Find("txtMinDCChannel" & i, False)(0), "MinDC_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage7.Controls.Find("txtMaxDCChannel" + Trim(Format(i, "")), False)(0), TextBox), "MaxDC_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage7.Controls.Find("txtMaxDCChannel" & i, False)(0), "MaxDC_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage7.Controls.Find("txtDCTypeChannel" + Trim(Format(i, "")), False)(0), TextBox), "DCType_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage7.Controls.Find("txtDCTypeChannel" & i, False)(0), "DCType_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For
             End If
 
-            If write_single_param(CType(TabPage7.Controls.Find("txtDCZeroChannel" + Trim(Format(i, "")), False)(0), TextBox), "DC_Null_" + Trim(Format(i, ""))) = False Then result = result + 1
+            If write_single_param(TabPage7.Controls.Find("txtDCZeroChannel" & i, False)(0), "DC_Null_" & i) = False Then result = result + 1
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
             If msgbox_rtr = MsgBoxResult.Cancel Then
                 Exit For

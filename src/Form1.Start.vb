@@ -142,12 +142,12 @@ Partial Public Class Form1
         SerialPort1.Encoding = System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)
 
         If CheckForPritevioAdapter.ErrorCode <> 0 Then
-            NBBToolStripMenuItem.Visible = 1
-            NBBToolStripMenuItem.Enabled = 0
+            NBBToolStripMenuItem.Visible = True
+            NBBToolStripMenuItem.Enabled = False
             ToolStripStatusLabel2.Text = "PRITEVIO Adaptor not available"
         Else
-            NBBToolStripMenuItem.Visible = 1
-            NBBToolStripMenuItem.Enabled = 1
+            NBBToolStripMenuItem.Visible = True
+            NBBToolStripMenuItem.Enabled = True
             ToolStripStatusLabel2.Text = "PRITEVIO Adaptor available"
         End If
         ' The progress bar fills the status strip width left over by the three labels, minus 25
@@ -224,23 +224,23 @@ Partial Public Class Form1
                 If InStr(License.license_2, str_temp) <> 0 Then
                     Select Case i
                         Case 0
-                            BT_WriteOverview.Enabled = 0 'Only read allowed
+                            BT_WriteOverview.Enabled = False 'Only read allowed
                         Case 1
-                            BT_WriteSystem.Enabled = 0
+                            BT_WriteSystem.Enabled = False
                         Case 2
-                            BT_WriteApplication.Enabled = 0
+                            BT_WriteApplication.Enabled = False
                         Case 3
-                            BT_WritePWMOutput.Enabled = 0
+                            BT_WritePWMOutput.Enabled = False
                         Case 4
-                            BT_WritePWMOptions.Enabled = 0
+                            BT_WritePWMOptions.Enabled = False
                         Case 5
-                            BT_WritePWMFilterSlope.Enabled = 0
+                            BT_WritePWMFilterSlope.Enabled = False
                         Case 6
-                            BT_WriteAnalogOutput.Enabled = 0
+                            BT_WriteAnalogOutput.Enabled = False
                         Case 7
-                            BT_WriteAnalogInput.Enabled = 0
+                            BT_WriteAnalogInput.Enabled = False
                         Case 8
-                            BT_WriteCANBus.Enabled = 0
+                            BT_WriteCANBus.Enabled = False
                     End Select
                 ElseIf InStr(License.license_1, str_temp) <> 0 Then
 

@@ -362,7 +362,7 @@ L1:
 
             ' Text boxes are numbered from 1 but the device keys from 0. So n = 0 pairs
             ' txtApplParam1 with AppliPar_0, and n = 15 pairs txtApplParam16 with AppliPar_15.
-            If Not read_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not read_single_param(Me.TabPage3.Controls.Find("txtApplParam" & (n + 1), False)(0), "AppliPar_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -409,7 +409,7 @@ L0:
         For n = 0 To 15
             ' This uses the same offset as the read. Box txtApplParam(n + 1) is written under key
             ' AppliPar_n, e.g. txtApplParam1 goes to AppliPar_0.
-            If Not write_single_param(Me.TabPage3.Controls.Find("txtApplParam" & Trim(Format(n + 1, "")), False)(0), "AppliPar_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not write_single_param(Me.TabPage3.Controls.Find("txtApplParam" & (n + 1), False)(0), "AppliPar_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -464,7 +464,7 @@ L0:
             ' txtMinAChannel3 from Par_MinA_3. Find searches only the direct children of TabPage4.
             ' If no box matches, the (0) index raises an error and control jumps to L0, which counts
             ' it as a failure.
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & n, False)(0), "Par_MinA_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -472,19 +472,19 @@ L0:
             ' channels untouched.
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & n, False)(0), "Par_MaxA_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & n, False)(0), "Par_MinB_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not read_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & n, False)(0), "Par_MaxB_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
@@ -530,25 +530,25 @@ L0:
 
             ' Box and key share the channel number here too, e.g. n = 3 writes txtMinAChannel3 to
             ' Par_MinA_3.
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & Trim(Format(n, "")), False)(0), "Par_MinA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinAChannel" & n, False)(0), "Par_MinA_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & Trim(Format(n, "")), False)(0), "Par_MaxA_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxAChannel" & n, False)(0), "Par_MaxA_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & Trim(Format(n, "")), False)(0), "Par_MinB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMinBChannel" & n, False)(0), "Par_MinB_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 
             If msgbox_rtr = vbCancel Then Exit For
 
-            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & Trim(Format(n, "")), False)(0), "Par_MaxB_" & Trim(Format(n, ""))) Then error_counter = error_counter + 1
+            If Not write_single_param(Me.TabPage4.Controls.Find("txtMaxBChannel" & n, False)(0), "Par_MaxB_" & n) Then error_counter = error_counter + 1
 
             ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1
 

@@ -616,7 +616,7 @@ Public Module functions
         Reset_InData()
 
         ' Bit 7 of byte 2 marks a write.
-        If ParWrite = 1 Then
+        If ParWrite = P_WRITE Then
             OutDat(2) = &H80
         Else
             OutDat(2) = &H0
@@ -655,7 +655,7 @@ Public Module functions
                 fb_receive_data.low_val = InDat(5)
                 fb_receive_data.ack_val = InDat(2)
 
-                If ParWrite = 1 Then
+                If ParWrite = P_WRITE Then
                     If (fb_receive_data.low_val = ValLowByte) And (fb_receive_data.high_val = ValHighByte) Then
                         fb_receive_data.no_error = True
                     Else
@@ -908,7 +908,7 @@ Public Module functions
         OutDat(0) = &HFF
         OutDat(1) = KeyParamReq
 
-        If ParWrite = 1 Then
+        If ParWrite = P_WRITE Then
             OutDat(2) = &H80
         Else
             OutDat(2) = &H0
@@ -975,7 +975,7 @@ Public Module functions
                 fb_receive_data.val14 = InDat(18)
 
 
-                If ParWrite = 1 Then
+                If ParWrite = P_WRITE Then
 
                     ' A write is confirmed when the first seven echoed bytes, reply bytes 5 to 11,
                     ' equal val1 to val7.
@@ -1090,7 +1090,7 @@ Public Module functions
                 ReadHWData.no_error = True
             Else
                 ' Same Nr 510 exception as in ReadData.
-                If (NewFeedback_read.no_error And (EmpfParam.SelectValues(ArrName, "Nr") = 510)) Then
+                If (NewFeedback_read.no_error And (EmpfParam.SelectValues(ArrName, "Nr") = cv_HW_Code)) Then
                     ReadHWData.no_error = True
                 Else
                     ReadHWData.no_error = False
@@ -1294,7 +1294,7 @@ Public Module functions
                 ReadData.no_error = True
             Else
                 ' An entry whose Nr is 510 is accepted even when the ack differs.
-                If (NewFeedback_read.no_error And (EmpfParam.SelectValues(ArrName, "Nr") = 510)) Then
+                If (NewFeedback_read.no_error And (EmpfParam.SelectValues(ArrName, "Nr") = cv_HW_Code)) Then
                     ReadData.no_error = True
                 Else
                     ReadData.no_error = False
@@ -1335,7 +1335,7 @@ Public Module functions
         OutDat(0) = &HFF
         OutDat(1) = KeyParamReq
 
-        If ParWrite = 1 Then
+        If ParWrite = P_WRITE Then
             OutDat(2) = &H80
         Else
             OutDat(2) = &H0
@@ -1401,7 +1401,7 @@ Public Module functions
                 fb_receive_data.val13 = InDat(17)
                 fb_receive_data.val14 = InDat(18)
 
-                If ParWrite = 1 Then
+                If ParWrite = P_WRITE Then
                     If (fb_receive_data.low_val = ValLowByte) And (fb_receive_data.high_val = ValHighByte) Then
                         fb_receive_data.no_error = True
                     Else
@@ -1434,7 +1434,7 @@ Public Module functions
                     fb_receive_data.val13 = InDat(17)
                     fb_receive_data.val14 = InDat(18)
 
-                    If ParWrite = 1 Then
+                    If ParWrite = P_WRITE Then
                         If (fb_receive_data.low_val = ValLowByte) And (fb_receive_data.high_val = ValHighByte) Then
                             fb_receive_data.no_error = True
                         Else
@@ -1579,7 +1579,7 @@ Public Module functions
             Form1.ToolStripStatusLabel3.Text = (result + " OK")
             Form1.ToolStripStatusLabel3.ForeColor = Drawing.Color.Green
         Else
-            Form1.ToolStripStatusLabel3.Text = CStr(CStr(error_counter) + " " + result + " Error" & IIf(error_counter > 1, "s", ""))
+            Form1.ToolStripStatusLabel3.Text = CStr(error_counter) + " " + result + " Error" & IIf(error_counter > 1, "s", "")
             Form1.ToolStripStatusLabel3.ForeColor = Drawing.Color.Red
         End If
         ' The progress bar takes the width left over by the three labels, less 25 pixels.
