@@ -106,9 +106,8 @@ Partial Module EmpfParam
                 FileSection = "IMIN_N_Par"
                 InfoD = "ADC I Min Negativ 0"
                 InfoE = "ADC I Min Negativ 0"
-                ' This uses cv_value19, which is 20, not the literal 19 that the Imax_n
-                ' entries use.
-                ArrNr = cv_value19
+                ' This uses array 20, not the 19 that the Imax_n entries use.
+                ArrNr = 20
                 ElemNr = 0
                 DataType = "WORD"
                 NonInitVal = "65535"
@@ -125,7 +124,7 @@ Partial Module EmpfParam
                 FileSection = "IMIN_N_Par"
                 InfoD = "ADC I Min Negativ 1"
                 InfoE = "ADC I Min Negativ 1"
-                ArrNr = cv_value19
+                ArrNr = 20
                 ElemNr = 1
                 DataType = "WORD"
                 NonInitVal = "65535"
@@ -142,7 +141,7 @@ Partial Module EmpfParam
                 FileSection = "IMIN_N_Par"
                 InfoD = "ADC I Min Negativ 2"
                 InfoE = "ADC I Min Negativ 2"
-                ArrNr = cv_value19
+                ArrNr = 20
                 ElemNr = 2
                 DataType = "WORD"
                 NonInitVal = "65535"
@@ -159,7 +158,7 @@ Partial Module EmpfParam
                 FileSection = "IMIN_N_Par"
                 InfoD = "ADC I Min Negativ 3"
                 InfoE = "ADC I Min Negativ 3"
-                ArrNr = cv_value19
+                ArrNr = 20
                 ElemNr = 3
                 DataType = "WORD"
                 NonInitVal = "65535"
@@ -314,8 +313,8 @@ Partial Module EmpfParam
                 FileSection = ""
                 InfoD = ""
                 InfoE = ""
-                ArrNr = cv_MaxB_Channel_6
-                ElemNr = cv_MaxB_Channel_6
+                ArrNr = 255
+                ElemNr = 255
                 DataType = "NONE"
                 NonInitVal = ""
                 SafeInitVal = ""

@@ -44,7 +44,7 @@ Partial Module EmpfParam
                 ' ArrNr selects the block shared by all twenty MinDC channels, and ElemNr selects
                 ' the slot within it. Where a literal is used, channel n takes element n minus 1,
                 ' so MinDC_1 is element 0 and MinDC_10 is element 9.
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 0
                 ' Every BYTE entry pairs a NonInitVal of 255, the largest unsigned byte value,
                 ' with a SafeInitVal of 0 and uses 5 for both acknowledge values.
@@ -66,7 +66,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 2"
                 InfoE = "MinDC 2"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 1
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -84,7 +84,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 3"
                 InfoE = "MinDC 3"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 2
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -100,7 +100,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 4"
                 InfoE = "MinDC 4"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 3
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -116,7 +116,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 5"
                 InfoE = "MinDC 5"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 4
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -132,7 +132,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 6"
                 InfoE = "MinDC 6"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 5
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -148,7 +148,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 7"
                 InfoE = "MinDC 7"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 6
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -164,7 +164,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 8"
                 InfoE = "MinDC 8"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 7
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -180,7 +180,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 9"
                 InfoE = "MinDC 9"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 8
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -198,7 +198,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 10"
                 InfoE = "MinDC 10"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ElemNr = 9
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -214,12 +214,10 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 11"
                 InfoE = "MinDC 11"
-                ArrNr = cv_TimeSquelsh
-                ' Channels 11 to 19 take their element index from the named constants cv_ChannelNo
-                ' through cv_TimeNotAus instead of a literal. Each channel uses the same constant
-                ' in all four groups. Changing one of those constants moves that channel's slot in
-                ' MinDC, MaxDC, DCType and DC_Null together.
-                ElemNr = cv_ChannelNo
+                ArrNr = 16
+                ' Channel n takes element n - 1, the same in all four groups: MinDC, MaxDC, DCType
+                ' and DC_Null.
+                ElemNr = 10
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -234,8 +232,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 12"
                 InfoE = "MinDC 12"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_ChStart
+                ArrNr = 16
+                ElemNr = 11
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -250,8 +248,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 13"
                 InfoE = "MinDC 13"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_ChStop
+                ArrNr = 16
+                ElemNr = 12
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -266,8 +264,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 14"
                 InfoE = "MinDC 14"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_ChBlockStart
+                ArrNr = 16
+                ElemNr = 13
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -282,8 +280,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 15"
                 InfoE = "MinDC 15"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_ChBlockStop
+                ArrNr = 16
+                ElemNr = 14
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -298,8 +296,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 16"
                 InfoE = "MinDC 16"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_BDDS_Release
+                ArrNr = 16
+                ElemNr = 15
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -314,8 +312,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 17"
                 InfoE = "MinDC 17"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_TimeSquelsh
+                ArrNr = 16
+                ElemNr = 16
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -330,8 +328,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 18"
                 InfoE = "MinDC 18"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_TimeTelegram
+                ArrNr = 16
+                ElemNr = 17
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -346,8 +344,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 19"
                 InfoE = "MinDC 19"
-                ArrNr = cv_TimeSquelsh
-                ElemNr = cv_TimeNotAus
+                ArrNr = 16
+                ElemNr = 18
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -362,7 +360,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MIN_DC"
                 InfoD = "MinDC 20"
                 InfoE = "MinDC 20"
-                ArrNr = cv_TimeSquelsh
+                ArrNr = 16
                 ' Channel 20 returns to a literal index: 19, one below the channel number.
                 ElemNr = 19
                 DataType = "BYTE"
@@ -375,7 +373,7 @@ Partial Module EmpfParam
 
 
             ' The MaxDC group mirrors MinDC channel for channel, with the same element indices.
-            ' Its block is given by cv_TimeTelegram and it is stored in section Par_MAX_DC.
+            ' Its block is array 17 and it is stored in section Par_MAX_DC.
             Case "MaxDC_1", "MaxDC_01"
                 Nr = cv_MaxDC_1
                 Name = "MaxDC_1"
@@ -383,7 +381,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 1"
                 InfoE = "MaxDC 1"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 0
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -399,7 +397,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 2"
                 InfoE = "MaxDC 2"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 1
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -415,7 +413,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 3"
                 InfoE = "MaxDC 3"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 2
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -431,7 +429,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 4"
                 InfoE = "MaxDC 4"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 3
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -447,7 +445,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 5"
                 InfoE = "MaxDC 5"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 4
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -463,7 +461,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 6"
                 InfoE = "MaxDC 6"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 5
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -479,7 +477,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 7"
                 InfoE = "MaxDC 7"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 6
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -495,7 +493,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 8"
                 InfoE = "MaxDC 8"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 7
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -511,7 +509,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 9"
                 InfoE = "MaxDC 9"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 8
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -527,7 +525,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 10"
                 InfoE = "MaxDC 10"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 9
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -543,8 +541,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 11"
                 InfoE = "MaxDC 11"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_ChannelNo
+                ArrNr = 17
+                ElemNr = 10
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -559,8 +557,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 12"
                 InfoE = "MaxDC 12"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_ChStart
+                ArrNr = 17
+                ElemNr = 11
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -575,8 +573,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 13"
                 InfoE = "MaxDC 13"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_ChStop
+                ArrNr = 17
+                ElemNr = 12
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -591,8 +589,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 14"
                 InfoE = "MaxDC 14"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_ChBlockStart
+                ArrNr = 17
+                ElemNr = 13
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -607,8 +605,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 15"
                 InfoE = "MaxDC 15"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_ChBlockStop
+                ArrNr = 17
+                ElemNr = 14
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -623,8 +621,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 16"
                 InfoE = "MaxDC 16"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_BDDS_Release
+                ArrNr = 17
+                ElemNr = 15
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -639,8 +637,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 17"
                 InfoE = "MaxDC 17"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_TimeSquelsh
+                ArrNr = 17
+                ElemNr = 16
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -655,8 +653,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 18"
                 InfoE = "MaxDC 18"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_TimeTelegram
+                ArrNr = 17
+                ElemNr = 17
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -671,8 +669,8 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 19"
                 InfoE = "MaxDC 19"
-                ArrNr = cv_TimeTelegram
-                ElemNr = cv_TimeNotAus
+                ArrNr = 17
+                ElemNr = 18
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -687,7 +685,7 @@ Partial Module EmpfParam
                 FileSection = "Par_MAX_DC"
                 InfoD = "MaxDC 20"
                 InfoE = "MaxDC 20"
-                ArrNr = cv_TimeTelegram
+                ArrNr = 17
                 ElemNr = 19
                 DataType = "BYTE"
                 NonInitVal = "255"
@@ -707,8 +705,8 @@ Partial Module EmpfParam
                 FileSection = "Par_DC_Type"
                 InfoD = "DCType_01"
                 InfoE = "DCType_01"
-                ' The DCType block is given as the literal 23 rather than a named constant. The
-                ' slots within it follow the same channel-to-element mapping as MinDC and MaxDC.
+                ' The DCType block is array 23. The slots within it follow the same
+                ' channel-to-element mapping as MinDC and MaxDC.
                 ArrNr = 23
                 ElemNr = 0
                 DataType = "BYTE"
@@ -870,7 +868,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_11"
                 InfoE = "DCType_11"
                 ArrNr = 23
-                ElemNr = cv_ChannelNo
+                ElemNr = 10
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -886,7 +884,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_12"
                 InfoE = "DCType_12"
                 ArrNr = 23
-                ElemNr = cv_ChStart
+                ElemNr = 11
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -902,7 +900,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_13"
                 InfoE = "DCType_13"
                 ArrNr = 23
-                ElemNr = cv_ChStop
+                ElemNr = 12
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -918,7 +916,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_14"
                 InfoE = "DCType_14"
                 ArrNr = 23
-                ElemNr = cv_ChBlockStart
+                ElemNr = 13
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -934,7 +932,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_15"
                 InfoE = "DCType_15"
                 ArrNr = 23
-                ElemNr = cv_ChBlockStop
+                ElemNr = 14
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -950,7 +948,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_16"
                 InfoE = "DCType_16"
                 ArrNr = 23
-                ElemNr = cv_BDDS_Release
+                ElemNr = 15
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -966,7 +964,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_17"
                 InfoE = "DCType_17"
                 ArrNr = 23
-                ElemNr = cv_TimeSquelsh
+                ElemNr = 16
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -982,7 +980,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_18"
                 InfoE = "DCType_18"
                 ArrNr = 23
-                ElemNr = cv_TimeTelegram
+                ElemNr = 17
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -998,7 +996,7 @@ Partial Module EmpfParam
                 InfoD = "DCType_19"
                 InfoE = "DCType_19"
                 ArrNr = 23
-                ElemNr = cv_TimeNotAus
+                ElemNr = 18
                 DataType = "BYTE"
                 NonInitVal = "255"
                 SafeInitVal = "0"
@@ -1200,7 +1198,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 11"
                 InfoE = "DC zero point 11"
                 ArrNr = 24
-                ElemNr = cv_ChannelNo
+                ElemNr = 10
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1216,7 +1214,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 12"
                 InfoE = "DC zero point 12"
                 ArrNr = 24
-                ElemNr = cv_ChStart
+                ElemNr = 11
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1232,7 +1230,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 13"
                 InfoE = "DC zero point 13"
                 ArrNr = 24
-                ElemNr = cv_ChStop
+                ElemNr = 12
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1248,7 +1246,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 14"
                 InfoE = "DC zero point 14"
                 ArrNr = 24
-                ElemNr = cv_ChBlockStart
+                ElemNr = 13
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1264,7 +1262,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 15"
                 InfoE = "DC zero point 15"
                 ArrNr = 24
-                ElemNr = cv_ChBlockStop
+                ElemNr = 14
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1280,7 +1278,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 16"
                 InfoE = "DC zero point 16"
                 ArrNr = 24
-                ElemNr = cv_BDDS_Release
+                ElemNr = 15
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1296,7 +1294,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 17"
                 InfoE = "DC zero point 17"
                 ArrNr = 24
-                ElemNr = cv_TimeSquelsh
+                ElemNr = 16
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1312,7 +1310,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 18"
                 InfoE = "DC zero point 18"
                 ArrNr = 24
-                ElemNr = cv_TimeTelegram
+                ElemNr = 17
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1328,7 +1326,7 @@ Partial Module EmpfParam
                 InfoD = "DC Nullpunkt 19"
                 InfoE = "DC zero point 19"
                 ArrNr = 24
-                ElemNr = cv_TimeNotAus
+                ElemNr = 18
                 DataType = "WORD"
                 NonInitVal = "65535"
                 SafeInitVal = "0"
@@ -1366,10 +1364,10 @@ Partial Module EmpfParam
                 FileSection = ""
                 InfoD = ""
                 InfoE = ""
-                ' Both indices take cv_MaxB_Channel_6 here rather than 0. A caller that uses ArrNr
-                ' or ElemNr without first checking ValueFound gets that value.
-                ArrNr = cv_MaxB_Channel_6
-                ElemNr = cv_MaxB_Channel_6
+                ' Both indices are 255 here rather than 0. A caller that uses ArrNr or ElemNr
+                ' without first checking ValueFound gets that value.
+                ArrNr = 255
+                ElemNr = 255
                 DataType = "NONE"
                 NonInitVal = ""
                 SafeInitVal = ""

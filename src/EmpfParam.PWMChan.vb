@@ -291,7 +291,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 11"
             InfoE = "Par Min A 11"
             ArrNr = 2
-            ElemNr = cv_ChannelNo
+            ElemNr = 10
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -309,7 +309,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 12"
             InfoE = "Par Min A 12"
             ArrNr = 2
-            ElemNr = cv_ChStart
+            ElemNr = 11
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -327,7 +327,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 13"
             InfoE = "Par Min A 13"
             ArrNr = 2
-            ElemNr = cv_ChStop
+            ElemNr = 12
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -345,7 +345,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 14"
             InfoE = "Par Min A 14"
             ArrNr = 2
-            ElemNr = cv_ChBlockStart
+            ElemNr = 13
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -363,7 +363,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 15"
             InfoE = "Par Min A 15"
             ArrNr = 2
-            ElemNr = cv_ChBlockStop
+            ElemNr = 14
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -381,7 +381,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 16"
             InfoE = "Par Min A 16"
             ArrNr = 2
-            ElemNr = cv_BDDS_Release
+            ElemNr = 15
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -399,7 +399,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 17"
             InfoE = "Par Min A 17"
             ArrNr = 2
-            ElemNr = cv_TimeSquelsh
+            ElemNr = 16
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -417,7 +417,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 18"
             InfoE = "Par Min A 18"
             ArrNr = 2
-            ElemNr = cv_TimeTelegram
+            ElemNr = 17
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -435,7 +435,7 @@ Partial Module EmpfParam
             InfoD = "Par Min A 19"
             InfoE = "Par Min A 19"
             ArrNr = 2
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -658,7 +658,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 11"
             InfoE = "Par Max A 11"
             ArrNr = 4
-            ElemNr = cv_ChannelNo
+            ElemNr = 10
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -676,7 +676,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 12"
             InfoE = "Par Max A 12"
             ArrNr = 4
-            ElemNr = cv_ChStart
+            ElemNr = 11
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -694,7 +694,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 13"
             InfoE = "Par Max A 13"
             ArrNr = 4
-            ElemNr = cv_ChStop
+            ElemNr = 12
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -712,7 +712,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 14"
             InfoE = "Par Max A 14"
             ArrNr = 4
-            ElemNr = cv_ChBlockStart
+            ElemNr = 13
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -730,7 +730,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 15"
             InfoE = "Par Max A 15"
             ArrNr = 4
-            ElemNr = cv_ChBlockStop
+            ElemNr = 14
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -748,7 +748,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 16"
             InfoE = "Par Max A 16"
             ArrNr = 4
-            ElemNr = cv_BDDS_Release
+            ElemNr = 15
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -766,7 +766,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 17"
             InfoE = "Par Max A 17"
             ArrNr = 4
-            ElemNr = cv_TimeSquelsh
+            ElemNr = 16
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -784,7 +784,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 18"
             InfoE = "Par Max A 18"
             ArrNr = 4
-            ElemNr = cv_TimeTelegram
+            ElemNr = 17
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -802,7 +802,7 @@ Partial Module EmpfParam
             InfoD = "Par Max A 19"
             InfoE = "Par Max A 19"
             ArrNr = 4
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1029,7 +1029,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 11"
             InfoE = "Par Min B 11"
             ArrNr = 1
-            ElemNr = cv_ChannelNo
+            ElemNr = 10
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1047,7 +1047,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 12"
             InfoE = "Par Min B 12"
             ArrNr = 1
-            ElemNr = cv_ChStart
+            ElemNr = 11
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1065,7 +1065,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 13"
             InfoE = "Par Min B 13"
             ArrNr = 1
-            ElemNr = cv_ChStop
+            ElemNr = 12
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1083,7 +1083,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 14"
             InfoE = "Par Min B 14"
             ArrNr = 1
-            ElemNr = cv_ChBlockStart
+            ElemNr = 13
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1101,7 +1101,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 15"
             InfoE = "Par Min B 15"
             ArrNr = 1
-            ElemNr = cv_ChBlockStop
+            ElemNr = 14
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1119,7 +1119,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 16"
             InfoE = "Par Min B 16"
             ArrNr = 1
-            ElemNr = cv_BDDS_Release
+            ElemNr = 15
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1137,7 +1137,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 17"
             InfoE = "Par Min B 17"
             ArrNr = 1
-            ElemNr = cv_TimeSquelsh
+            ElemNr = 16
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1155,7 +1155,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 18"
             InfoE = "Par Min B 18"
             ArrNr = 1
-            ElemNr = cv_TimeTelegram
+            ElemNr = 17
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1173,7 +1173,7 @@ Partial Module EmpfParam
             InfoD = "Par Min B 19"
             InfoE = "Par Min B 19"
             ArrNr = 1
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1394,7 +1394,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 11"
             InfoE = "Par Max B 11"
             ArrNr = 3
-            ElemNr = cv_ChannelNo
+            ElemNr = 10
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1412,7 +1412,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 12"
             InfoE = "Par Max B 12"
             ArrNr = 3
-            ElemNr = cv_ChStart
+            ElemNr = 11
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1430,7 +1430,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 13"
             InfoE = "Par Max B 13"
             ArrNr = 3
-            ElemNr = cv_ChStop
+            ElemNr = 12
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1448,7 +1448,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 14"
             InfoE = "Par Max B 14"
             ArrNr = 3
-            ElemNr = cv_ChBlockStart
+            ElemNr = 13
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1466,7 +1466,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 15"
             InfoE = "Par Max B 15"
             ArrNr = 3
-            ElemNr = cv_ChBlockStop
+            ElemNr = 14
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1484,7 +1484,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 16"
             InfoE = "Par Max B 16"
             ArrNr = 3
-            ElemNr = cv_BDDS_Release
+            ElemNr = 15
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1502,7 +1502,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 17"
             InfoE = "Par Max B 17"
             ArrNr = 3
-            ElemNr = cv_TimeSquelsh
+            ElemNr = 16
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1520,7 +1520,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 18"
             InfoE = "Par Max B 18"
             ArrNr = 3
-            ElemNr = cv_TimeTelegram
+            ElemNr = 17
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1538,7 +1538,7 @@ Partial Module EmpfParam
             InfoD = "Par Max B 19"
             InfoE = "Par Max B 19"
             ArrNr = 3
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             DataType = "WORD"
             NonInitVal = "65535"
             SafeInitVal = "0"
@@ -1576,8 +1576,8 @@ Partial Module EmpfParam
             FileSection = ""
             InfoD = ""
             InfoE = ""
-            ArrNr = cv_MaxB_Channel_6
-            ElemNr = cv_MaxB_Channel_6
+            ArrNr = 255
+            ElemNr = 255
             ' This is the only place where DataType is anything other than "WORD".
             DataType = "NONE"
             NonInitVal = ""

@@ -109,8 +109,8 @@ Partial Module EmpfParam
                 FileSection = ""
                 InfoD = ""
                 InfoE = ""
-                ArrNr = cv_MaxB_Channel_6
-                ElemNr = cv_MaxB_Channel_6
+                ArrNr = 255
+                ElemNr = 255
                 DataType = "NONE"
                 NonInitVal = ""
                 SafeInitVal = ""

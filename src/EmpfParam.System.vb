@@ -36,7 +36,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
         ' Each alias in a Case list selects the same record. The record reports the Name set
         ' below, not the alias that was passed in.
         Case "SystemAddress", "SysAddress", "SysAdd"
-            i = 1
+            i = cv_SysAddress
             Name = "SystemAddress"
             FileName = "SysAddress"
             FileSection = "Address"
@@ -62,7 +62,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyParamAnswer = "-"
 
         Case "OemCode", "Oem"
-            i = 2
+            i = cv_OemCode
             Name = "OemCode"
             FileName = "OemCode"
             FileSection = "Address"
@@ -80,7 +80,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "TransmitPower", "TransmPow"
-            i = 3
+            i = cv_TransmitPower
             Name = "TransmitPower"
             FileName = "TransmitPower"
             FileSection = "Radio Data"
@@ -98,8 +98,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "ChannelNumber", "ChannelNo"
-            ' Nr mixes literals and cv_ constants, so the literal sequence 1 to 9 does not follow
-            ' the case order. FreqComp, for example, is 4 and comes after the channel items.
+            ' Nr does not follow the case order. FreqComp, for example, is 4 and comes after the
+            ' channel items.
             i = cv_ChannelNo
             Name = "ChannelNo"
             FileName = "ChannelNo"
@@ -190,7 +190,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "FrequencyCompensation", "FreqComp"
-            i = 4
+            i = cv_FreqComp
             Name = "FreqComp"
             ' FileName differs from Name here ("Freq.Comp" against "FreqComp"), so file access has
             ' to use FileName, not Name.
@@ -212,7 +212,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
         ' The alias with a space is matched as written, and Name and FileName keep the space as
         ' well.
         Case "RSSIThreshold", "RSSI Threshold"
-            i = 5
+            i = cv_RSSI_Threshold
             Name = "RSSI Threshold"
             FileName = "RSSI Threshold"
             FileSection = "Radio Data"
@@ -238,10 +238,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "BDDS (Rueckmeldung)"
             InfoE = "BDDS (Feedback)"
 
-            ' From here on, element numbers reuse the cv_ constants that also serve as Nr for the
-            ' channel and time items. Changing one of those constants moves this element and that
-            ' item's Nr together.
-            ElemNr = cv_ChannelNo
+            ElemNr = 10
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -259,7 +256,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Squelsh-Zeit"
             InfoE = "Squelsh Time"
 
-            ElemNr = cv_ChStart
+            ElemNr = 11
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -277,7 +274,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Telegramm-Zeit"
             InfoE = "Telegram Time"
 
-            ElemNr = cv_ChStop
+            ElemNr = 12
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -295,7 +292,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "NotAus-Zeit"
             InfoE = "NotAus Time"
 
-            ElemNr = cv_ChBlockStart
+            ElemNr = 13
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -306,14 +303,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "PhaseCompensation", "PhaseComp"
-            i = 6
+            i = cv_PhaseComp
             Name = "PhaseComp"
             FileName = "PhaseComp"
             FileSection = "Radio Data"
             InfoD = "Phasenkompensation"
             InfoE = "Phase Compensation"
 
-            ElemNr = cv_ChBlockStop
+            ElemNr = 14
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -324,14 +321,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "GainCompensation", "GainComp"
-            i = 7
+            i = cv_GainComp
             Name = "GainComp"
             FileName = "GainComp"
             FileSection = "Radio Data"
             InfoD = "Gewinn-Kompensation"
             InfoE = "Gain Compensation"
 
-            ElemNr = cv_BDDS_Release
+            ElemNr = 15
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -342,14 +339,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "RadioBaudRate"
-            i = 8
+            i = cv_RadioBaudRate
             Name = "RadioBaudRate"
             FileName = "RadioBaudRate"
             FileSection = "Radio Data"
             InfoD = "Radio BaudRate"
             InfoE = "Radio BaudRate"
 
-            ElemNr = cv_TimeSquelsh
+            ElemNr = 16
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -360,14 +357,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         Case "TransceiverMode", "TranscMode"
-            i = 9
+            i = cv_TranscMode
             Name = "TranscMode"
             FileName = "TranscMode"
             FileSection = "Radio Data"
             InfoD = "TranscMode"
             InfoE = "TranscMode"
 
-            ElemNr = cv_TimeTelegram
+            ElemNr = 17
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -378,14 +375,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
         ' value18 has FileSection "free" and shares its Nr of 19 with the next case.
         Case "value18"
-            i = 19
+            i = cv_value18
             Name = "value18"
             FileName = "value18"
             FileSection = "free"
             InfoD = "value18"
             InfoE = "value18"
 
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -398,14 +395,14 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
         ' FreqBand carries the same Nr, ElemNr, ArrNr and FileSection as value18. Only the name
         ' and the labels differ.
         Case "FreqBand"
-            i = 19
+            i = cv_FreqBand
             Name = "FreqBand"
             FileName = "FreqBand"
             FileSection = "free"
             InfoD = "Frequenzband"
             InfoE = "Frequency Band"
 
-            ElemNr = cv_TimeNotAus
+            ElemNr = 18
             ArrNr = 0
             Datatype = "BYTE"
             NonInitVal = "255"
@@ -443,9 +440,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
 
             ElemNr = 0
             ' All sixteen application parameters share this ArrNr and are told apart by ElemNr.
-            ' AppPar_0 to AppPar_9 use literal element numbers, while AppPar_10 to AppPar_15 take
-            ' theirs from cv_ constants.
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -465,7 +460,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 1"
 
             ElemNr = 1
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -483,7 +478,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 2"
 
             ElemNr = 2
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -501,7 +496,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 3"
 
             ElemNr = 3
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -519,7 +514,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 4"
 
             ElemNr = 4
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -537,7 +532,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 5"
 
             ElemNr = 5
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -555,7 +550,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 6"
 
             ElemNr = 6
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -573,7 +568,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 7"
 
             ElemNr = 7
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -591,7 +586,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 8"
 
             ElemNr = 8
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -609,7 +604,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "Application Parameter 9"
 
             ElemNr = 9
-            ArrNr = cv_TimeNotAus
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -626,8 +621,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 10"
             InfoE = "Application Parameter 10"
 
-            ElemNr = cv_ChannelNo
-            ArrNr = cv_TimeNotAus
+            ElemNr = 10
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -644,8 +639,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 11"
             InfoE = "Application Parameter 11"
 
-            ElemNr = cv_ChStart
-            ArrNr = cv_TimeNotAus
+            ElemNr = 11
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -662,8 +657,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 12"
             InfoE = "Application Parameter 12"
 
-            ElemNr = cv_ChStop
-            ArrNr = cv_TimeNotAus
+            ElemNr = 12
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -680,8 +675,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 13"
             InfoE = "Application Parameter 13"
 
-            ElemNr = cv_ChBlockStart
-            ArrNr = cv_TimeNotAus
+            ElemNr = 13
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -698,8 +693,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 14"
             InfoE = "Application Parameter 14"
 
-            ElemNr = cv_ChBlockStop
-            ArrNr = cv_TimeNotAus
+            ElemNr = 14
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -716,8 +711,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoD = "Application Parameter 15"
             InfoE = "Application Parameter 15"
 
-            ElemNr = cv_BDDS_Release
-            ArrNr = cv_TimeNotAus
+            ElemNr = 15
+            ArrNr = 18
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -726,8 +721,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyCol = EKeyCol
             KeyRow = EKeyRow
 
-        ' The two CAN parameters form their own array under ArrNr cv_BDDS_Release, as elements 0
-        ' and 1.
+        ' The two CAN parameters form their own array under ArrNr 15, as elements 0 and 1.
         Case "CAN_Par_0"
             i = cv_Can_par0
             Name = "CAN_Par_0"
@@ -737,7 +731,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "CAN Bus Parameter 0"
 
             ElemNr = 0
-            ArrNr = cv_BDDS_Release
+            ArrNr = 15
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -755,7 +749,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             InfoE = "CAN Bus Parameter 1"
 
             ElemNr = 1
-            ArrNr = cv_BDDS_Release
+            ArrNr = 15
             Datatype = "BYTE"
             NonInitVal = "255"
             SafeInitVal = "0"
@@ -765,7 +759,7 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             KeyRow = EKeyRow
 
         ' Production items do not use the EAdd and EKey constants. Both offsets are 0 and the key
-        ' position comes from cv_MinB constants. ProdDate is the only one with ArrNr 1.
+        ' position is their own. ProdDate is the only one with ArrNr 1.
         Case "ProdDate"
             i = cv_ProdDate
             Name = "ProdDate"
@@ -781,9 +775,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             SafeInitVal = "0"
             AddColP = 0
             AddRowP = 0
-            KeyCol = cv_MinB_Channel_16
-            KeyRow = cv_MinB_Channel_18
-
+            KeyCol = 215
+            KeyRow = 217
         Case "ProdNr"
             i = cv_ProdNr
             Name = "ProdNr"
@@ -799,10 +792,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             SafeInitVal = "0"
             AddColP = 0
             AddRowP = 0
-            KeyCol = cv_MinB_Channel_16
-            KeyRow = cv_MinB_Channel_18
-
-
+            KeyCol = 215
+            KeyRow = 217
         Case "HWCode"
             i = cv_HW_Code
             Name = "HWCode"
@@ -818,9 +809,8 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             SafeInitVal = "0"
             AddColP = 0
             AddRowP = 0
-            KeyCol = cv_MinB_Channel_2
-            ' HWCode takes its key column from a different cv_MinB constant and uses a literal key
-            ' row instead of EKeyRow.
+            KeyCol = 201
+            ' HWCode has a key column and key row of its own, unlike the other production items.
             KeyRow = 199
 
         ' Any name not listed lands here. Nr is 0, the texts and defaults are empty, Datatype is
@@ -832,9 +822,9 @@ Function SelectValues_System(ByVal StringVal, ByVal StringType)
             FileSection = ""
             InfoD = ""
             InfoE = ""
-            ' An unknown name gets cv_MaxB_Channel_6 for both ArrNr and ElemNr.
-            ArrNr = cv_MaxB_Channel_6
-            ElemNr = cv_MaxB_Channel_6
+            ' An unknown name gets 255 for both ArrNr and ElemNr.
+            ArrNr = 255
+            ElemNr = 255
             Datatype = "NONE"
             NonInitVal = ""
             SafeInitVal = ""
