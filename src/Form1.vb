@@ -3,11 +3,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Every control below is declared Friend WithEvents. Any code in the assembly can reach these
-    ''' controls directly, and every Handles clause that names one depends on its exact field name.
-    ''' Renaming a field therefore breaks handlers outside this declaration, not only here. This
-    ''' field stays Nothing until something assigns it, so code that disposes it must test for
-    ''' Nothing first.
+    ''' Every control in Form1.Controls.Designer.vb is declared Friend WithEvents. Any code in the
+    ''' assembly can reach these controls directly, and every Handles clause that names one depends
+    ''' on its exact field name. Renaming a field therefore breaks handlers outside that
+    ''' declaration, not only there. This field stays Nothing until something assigns it, so code
+    ''' that disposes it must test for Nothing first.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
